@@ -341,10 +341,10 @@ Partial Public Class Form1
                     Dim currdir As String = Environment.CurrentDirectory
                     ' Walk two directory levels up from the current directory to find
                     ' voorbeeldbijlage.pdf. For example, a path like C:\app\bin\Debug becomes
-                    ' C:\app. This requires at least two backslashes in the current path,
-                    ' otherwise Substring gets -1 and throws.
-                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf("\")))
-                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf("\")))
+                    ' C:\app. This requires at least two directory separators in the current
+                    ' path, otherwise Substring gets -1 and throws.
+                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
+                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
                     vernautorow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
                     ' Restore the original current directory so later relative paths in the
                     ' process resolve as before.
@@ -449,9 +449,9 @@ Partial Public Class Form1
                     'bestand
                     Dim currdir As String = Environment.CurrentDirectory
                     ' Same two-level climb as for the SOAP attachment, and it has the same
-                    ' requirement of at least two backslashes in the current directory.
-                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf("\")))
-                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf("\")))
+                    ' requirement of at least two directory separators in the current directory.
+                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
+                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
 
                     'toevoegen bijlage
                     data.Add("FILE", System.Convert.ToBase64String(File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))))
@@ -607,8 +607,8 @@ Partial Public Class Form1
             Dim currdir As String = Environment.CurrentDirectory
             ' Two levels up to reach voorbeeldbijlage.pdf, then back to the saved directory right
             ' after reading.
-            ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf("\")))
-            ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf("\")))
+            ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
+            ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
             vernautorow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
             ChDir(currdir)
 

@@ -1,5 +1,7 @@
+Imports System.IO
 Imports System.Reflection
-Imports System.Windows.Forms
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Records what MsgBox tells the user. Under Mono a MsgBox is a modal
@@ -33,8 +35,9 @@ End Class
 
 Friend Module Ui
 
-    ''' <summary>Shows a new Form1 as the program does, with the given method chosen.</summary>
+    ''' <summary>Shows a new Form1 as the program does, started from its output folder, with the given method chosen.</summary>
     Friend Function NieuwForm(ByVal methode As String) As Form1
+        Environment.CurrentDirectory = Path.Combine(StandIn.Wortel, "001_ixrivex", "src", "bin", "Debug")
         Dim form As New Form1()
         form.Show()
         form.combometh.SelectedItem = methode
@@ -55,5 +58,12 @@ Friend Module Ui
             Application.DoEvents()
             Return meldingen.Teksten
         End Using
+    End Function
+
+    ''' <summary>Logs in as the user does and returns what the user is told.</summary>
+    Friend Function Inloggen(ByVal form As Form1) As List(Of String)
+        Dim meldingen As List(Of String) = Klik(form.btnLogin)
+        Assert.NotEqual("", form.txtSessionId.Text)
+        Return meldingen
     End Function
 End Module
