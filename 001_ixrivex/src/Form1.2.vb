@@ -38,7 +38,7 @@ Partial Public Class Form1
 
 
         ' The method is picked by comparing the selected item with fixed strings. With no
-        ' selection, or with "XML", no branch runs and no login is attempted.
+        ' selection no branch runs and no login is attempted.
         Select Case combometh.SelectedItem
             Case "SOAP"
                 Dim prov As New GarneBex.GarneBexService 'Web services 
@@ -54,7 +54,16 @@ Partial Public Class Form1
                     KeepSession()
                 End If
             Case "XML"
-
+                Dim prov As New ws1_xml.ws1_xml 'Web services 
+                Dim sessionid As String = ""
+                Dim errorstring As String = ""
+                If prov.Login(txtPartnerKey.Text, txtOmgevingsCode.Text, sessionid, errorstring) = False Then
+                    MsgBox("Login mislukt: " & errorstring)
+                    Exit Sub
+                Else
+                    Me.txtSessionId.Text = sessionid
+                    KeepSession()
+                End If
             Case "API"
                 Dim data As New System.Collections.Specialized.NameValueCollection
 
@@ -71,7 +80,7 @@ Partial Public Class Form1
                 Try
                     Using client As New WebClient()
                         'data ophalen
-                        Dim resp As Byte() = client.UploadValues("https://api.example/ws1_api.aspx", "post", data)
+                        Dim resp As Byte() = client.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
 
                         'array bytes omzetten naar string
                         Dim responsebody As String = System.Text.Encoding.UTF8.GetString(resp)
@@ -130,7 +139,15 @@ Partial Public Class Form1
                         Me.lblKeepSession.Text = "Laatste keepsession uitgevoerd: " & Now.ToString
                     End If
                 Case "XML"
-
+                    Dim ws1 As New ws1_xml.ws1_xml
+                    Dim sessionid As String = Me.txtSessionId.Text
+                    Dim errorstring As String = ""
+                    If ws1.KeepSession(txtPartnerKey.Text, txtOmgevingsCode.Text, sessionid, errorstring) = False Then
+                        MsgBox("KeepSession mislukt: " & errorstring)
+                        Exit Function
+                    Else
+                        Me.lblKeepSession.Text = "Laatste keepsession uitgevoerd: " & Now.ToString
+                    End If
                 Case "API"
 
                     Dim data As New System.Collections.Specialized.NameValueCollection
@@ -149,7 +166,7 @@ Partial Public Class Form1
                         Using client As New WebClient()
                             ' The keep-alive posts the same three identifying fields as the login,
                             ' plus the current session id.
-                            Dim resp As Byte() = client.UploadValues("https://api.example/ws1_api.aspx", "post", data)
+                            Dim resp As Byte() = client.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
 
                             'array bytes omzetten naar string
                             Dim responsebody As String = System.Text.Encoding.UTF8.GetString(resp)
@@ -205,7 +222,17 @@ Partial Public Class Form1
                     Logout = True
                 End If
             Case "XML"
-
+                Dim ws1 As New ws1_xml.ws1_xml
+                Dim errorstring As String = ""
+                If ws1.Logout(txtPartnerKey.Text, txtOmgevingsCode.Text, sessionid, errorstring) = False Then
+                    MsgBox("Logout mislukt: " & errorstring)
+                    Logout = False
+                    Exit Function
+                Else
+                    Me.txtSessionId.Text = ""
+                    Me.lblKeepSession.Text = ""
+                    Logout = True
+                End If
             Case "API"
 
                 Dim data As New System.Collections.Specialized.NameValueCollection
@@ -222,7 +249,7 @@ Partial Public Class Form1
 
                 Try
                     Using client As New WebClient()
-                        Dim resp As Byte() = client.UploadValues("https://api.example/ws1_api.aspx", "post", data)
+                        Dim resp As Byte() = client.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
 
                         'array bytes omzetten naar string
                         Dim responsebody As String = System.Text.Encoding.UTF8.GetString(resp)
@@ -462,7 +489,7 @@ Partial Public Class Form1
 
                 Try
                     Using client As New WebClient()
-                        Dim resp As Byte() = client.UploadValues("https://api.example/ws1_api.aspx", "post", data)
+                        Dim resp As Byte() = client.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
 
                         'array bytes omzetten naar string
                         Dim responsebody As String = System.Text.Encoding.UTF8.GetString(resp)

@@ -132,7 +132,7 @@ Partial Public Class Form1
                     Try
                         Using wb As New WebClient
                             ' api call uitvoeren
-                            Dim response As Byte() = wb.UploadValues("https://garnebex.imuisonline.com/ws1_api.aspx", "post", data)
+                            Dim response As Byte() = wb.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
 
                             ' return waarde op het scherm tonen
                             Dim result_xmlstring As String = System.Text.Encoding.UTF8.GetString(response)
@@ -388,7 +388,7 @@ Partial Public Class Form1
                             ' api call uitvoeren
                             ' hier wordt HTTPS gebruikt. HTTPS is de veilige versie van HTTP.
                             ' everything going into or out of an SSL-protected web server is encrypted. 
-                            Dim response As Byte() = wb.UploadValues("https://garnebex.imuisonline.com/ws1_api.aspx", "post", data)
+                            Dim response As Byte() = wb.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
 
                             ' return waarde op het scherm tonen
                             Dim result_xmlstring As String = System.Text.Encoding.UTF8.GetString(response)
@@ -520,7 +520,7 @@ Partial Public Class Form1
                     Try
                         Using wb As New WebClient
                             ' api call uitvoeren
-                            Dim response As Byte() = wb.UploadValues("https://garnebex.imuisonline.com/ws1_api.aspx", "post", data)
+                            Dim response As Byte() = wb.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
 
                             ' return waarde op het scherm tonen
                             Dim result_xmlstring As String = System.Text.Encoding.UTF8.GetString(response)

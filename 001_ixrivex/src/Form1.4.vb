@@ -128,7 +128,7 @@ Partial Public Class Form1
                     Using wc As New System.Net.WebClient
                         ' UploadValues sends the collection as form fields in the request body.
                         ' The whole instruction travels as a single field holding the XML text.
-                        Dim result As Byte() = wc.UploadValues("https://garnebex.imuisonline.com/ws1_api.aspx", "post", ParDataslummen)
+                        Dim result As Byte() = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", ParDataslummen)
                         ' The response is always decoded as UTF-8, whatever encoding the server
                         ' declares.
                         Dim responsebody As String = System.Text.Encoding.UTF8.GetString(result)
@@ -258,7 +258,7 @@ Partial Public Class Form1
                 ParDataslummen.Add("STAMTABEL", CreateStamtabelInstructie)
                 Try
                     Using wc As New System.Net.WebClient
-                        Dim result As Byte() = wc.UploadValues("https://garnebex.imuisonline.com/ws1_api.aspx", "post", ParDataslummen)
+                        Dim result As Byte() = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", ParDataslummen)
                         Dim responsebody As String = System.Text.Encoding.UTF8.GetString(result)
                         Dim ResultDataset As New DataSet
                         Try
@@ -330,6 +330,33 @@ Partial Public Class Form1
                 ' table, the source is Nothing and the grid shows no rows.
                 DataGridView4.DataSource = ResultDataset.Tables("DATA")
             Case "XML"
+                Dim wsSvc As New ws1_xml.ws1_xml
+                Dim errFuncms As String = ""
+                Dim ResultXml As String = ""
+                Dim ParXmlDataset As New DataSet
+                Dim ParTable As DataTable
+                ParTable = ParXmlDataset.Tables.Add()
+                ParTable.Columns.Add("TABLE", GetType(String)).DefaultValue = "CREOPP"
+                ParTable.Columns.Add("SELECTFIELDS", GetType(String)).DefaultValue = "SALDO" & TAB & "DATVERV" & TAB & "DATLSTBET"
+                ParTable.Columns.Add("WHEREFIELDS", GetType(String)).DefaultValue = "CRE" & TAB & "FACT"
+                ParTable.Columns.Add("WHEREOPERATORS", GetType(String)).DefaultValue = "=" & TAB & "="
+                ParTable.Columns.Add("WHEREVALUES", GetType(String)).DefaultValue = txtCreNrInfo.Text & TAB & txtFactNrInfo.Text
+                ParTable.Columns.Add("ORDERBY", GetType(String)).DefaultValue = "FACT"
+                ParTable.Columns.Add("MAXRESULT", GetType(Integer)).DefaultValue = 0
+                ParTable.Columns.Add("PAGESIZE", GetType(Integer)).DefaultValue = 1
+                ParTable.Columns.Add("SELECTPAGE", GetType(Integer)).DefaultValue = 1
+                Dim ParRow As DataRow = ParTable.NewRow()
+                ParTable.Rows.Add(ParRow)
+                Dim xmlinstructie As New System.IO.StringWriter
+                ParXmlDataset.WriteXml(xmlinstructie)
+                If wsSvc.GetStamtabelRecords(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, xmlinstructie.ToString, ResultXml, errFuncms) = False Then
+                    MsgBox("GetStamtabelRecords mislukt: " + errFuncms)
+                    Exit Select
+                End If
+                Dim ResultDataset As New DataSet
+                ResultDataset.ReadXml(New XmlTextReader(New StringReader(ResultXml)) With {.XmlResolver = Nothing})
+                DataGridView4.Columns.Clear()
+                DataGridView4.DataSource = ResultDataset.Tables("DATA")
             Case "API"
                 Dim ParDataslummen As New NameValueCollection
                 ParDataslummen.Add("partnerkey", txtPartnerKey.Text)
@@ -361,7 +388,7 @@ Partial Public Class Form1
                 ParDataslummen.Add("SELECTIE", xmlSelectie)
                 Try
                     Using wc As New System.Net.WebClient
-                        Dim result As Byte() = wc.UploadValues("https://garnebex.imuisonline.com/ws1_api.aspx", "post", ParDataslummen)
+                        Dim result As Byte() = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", ParDataslummen)
                         Dim responsebody As String = System.Text.Encoding.UTF8.GetString(result)
                         Dim ResultDataset As New DataSet
                         Try

@@ -227,7 +227,7 @@ Partial Public Class Form1
                         Dim result As String
                         ' UploadValues posts the collection form-encoded. Network and HTTP errors
                         ' throw and end up in the outer Catch.
-                        byteResult = client.UploadValues("https://garnebex.imuisonline.com/ws1_api.aspx", "post", nvc)
+                        byteResult = client.UploadValues(My.Settings.ixrivex_ws1_api, "post", nvc)
                         ' The reply bytes are decoded as UTF-8 before they are parsed as XML.
                         result = System.Text.Encoding.UTF8.GetString(byteResult)
 
@@ -494,7 +494,7 @@ Partial Public Class Form1
                     Using client As New WebClient
                         Dim byteResult() As Byte
                         Dim result As String
-                        byteResult = client.UploadValues("https://garnebex.imuisonline.com/ws1_api.aspx", "post", nvc)
+                        byteResult = client.UploadValues(My.Settings.ixrivex_ws1_api, "post", nvc)
                         result = System.Text.Encoding.UTF8.GetString(byteResult)
 
                         Dim ds_soap As New DataSet

@@ -154,7 +154,7 @@ Partial Public Class Form1
 
                         ' UploadValues posts the collection as a form-encoded body. SELECTIE
                         ' carries the whole XML selection as one field value.
-                        byteArray = x.UploadValues("https://garnebex.imuisonline.com/ws1_api.aspx", "post", Voorbeeldinginvullingen)
+                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", Voorbeeldinginvullingen)
                         Dim response As String
 
                         ' The reply bytes are decoded as UTF-8 whatever charset the server
@@ -306,7 +306,7 @@ Partial Public Class Form1
                     Using x As New System.Net.WebClient
                         Dim byteArray As Byte()
 
-                        byteArray = x.UploadValues("https://garnebex.imuisonline.com/ws1_api.aspx", "post", Voorbeeldinginvullingen)
+                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", Voorbeeldinginvullingen)
                         Dim response As String
 
                         response = System.Text.Encoding.UTF8.GetString(byteArray)
@@ -413,7 +413,7 @@ Partial Public Class Form1
                     Using x As New System.Net.WebClient
                         Dim byteArray As Byte()
 
-                        byteArray = x.UploadValues("https://garnebex.imuisonline.com/ws1_api.aspx", "post", Voorbeeldinginvullingen)
+                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", Voorbeeldinginvullingen)
                         Dim response As String
 
                         response = System.Text.Encoding.UTF8.GetString(byteArray)

@@ -72,6 +72,16 @@ Namespace My
                 Return CType(Me("ixrivex_ws_dorrivex_garnebex"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://garnebex.imuisonline.com/ws1_api.aspx")>  _
+        Public ReadOnly Property ixrivex_ws1_api() As String
+            Get
+                Return CType(Me("ixrivex_ws1_api"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
