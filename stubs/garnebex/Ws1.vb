@@ -1,10 +1,10 @@
 ' Stand-in for the garnebex web services: ws1.asmx, every operation of GarneBex.GarneBexService
-' with DataSet parameters, answered from the shared store (Administratie).
+' with DataSet parameters (the session calls in Sessiedienst), answered from the shared store.
 Imports System.Web.Services
 
 <WebService(Namespace:="https://garnebex.imuisonline.com/")>
 Public Class Ws1
-    Inherits WebService
+    Inherits Sessiedienst
 
     ''' <summary>The address below which this stand-in serves its services.</summary>
     Friend Shared Function Basis() As String
@@ -17,25 +17,10 @@ Public Class Ws1
     End Function
 
     <WebMethod()>
-    Public Function Login(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByRef SessionId As String, ByRef Foutmelding As String) As Boolean
-        Return Administratie.Voer(SessionId, Foutmelding, Function() Administratie.Login(PartnerKey, Omgevingscode))
-    End Function
-
-    <WebMethod()>
     Public Function Login2(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByVal Username As String, ByVal Password As String, ByRef SessionId As String, ByRef ds_sessie As DataSet, ByRef Foutmelding As String) As Boolean
         Dim sessie As DataSet = Nothing
         Login2 = Administratie.Voer(SessionId, Foutmelding, Function() Administratie.Login2(PartnerKey, Omgevingscode, Username, Password, sessie))
         ds_sessie = sessie
-    End Function
-
-    <WebMethod()>
-    Public Function KeepSession(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByVal SessionId As String, ByRef Foutmelding As String) As Boolean
-        Return Administratie.Voer(Foutmelding, Sub() Administratie.Van(PartnerKey, Omgevingscode, SessionId))
-    End Function
-
-    <WebMethod()>
-    Public Function Logout(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByVal SessionId As String, ByRef Foutmelding As String) As Boolean
-        Return Administratie.Voer(Foutmelding, Sub() Administratie.Logout(PartnerKey, Omgevingscode, SessionId))
     End Function
 
     <WebMethod()>
@@ -85,10 +70,5 @@ Public Class Ws1
     <WebMethod()>
     Public Function DeleteStamtabelRecord(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByVal SessionId As String, ByVal Mutatie As DataSet, ByRef Foutmelding As String) As Boolean
         Return Administratie.Voer(Foutmelding, Sub() Administratie.Van(PartnerKey, Omgevingscode, SessionId).DeleteStamtabelRecord(Mutatie))
-    End Function
-
-    <WebMethod()>
-    Public Function CheckConnection() As Boolean
-        Return True
     End Function
 End Class

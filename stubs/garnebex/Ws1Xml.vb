@@ -6,7 +6,7 @@ Imports System.Xml
 
 <WebService(Namespace:="https://garnebex.imuisonline.com/")>
 Public Class Ws1Xml
-    Inherits WebService
+    Inherits Sessiedienst
 
     Friend Shared Function Lees(ByVal xml As String) As DataSet
         Dim ds As New DataSet()
@@ -22,21 +22,6 @@ Public Class Ws1Xml
         Dim xml As New StringWriter()
         ds.WriteXml(xml, XmlWriteMode.WriteSchema)
         Return xml.ToString()
-    End Function
-
-    <WebMethod()>
-    Public Function Login(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByRef SessionId As String, ByRef Foutmelding As String) As Boolean
-        Return Administratie.Voer(SessionId, Foutmelding, Function() Administratie.Login(PartnerKey, Omgevingscode))
-    End Function
-
-    <WebMethod()>
-    Public Function KeepSession(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByVal SessionId As String, ByRef Foutmelding As String) As Boolean
-        Return Administratie.Voer(Foutmelding, Sub() Administratie.Van(PartnerKey, Omgevingscode, SessionId))
-    End Function
-
-    <WebMethod()>
-    Public Function Logout(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByVal SessionId As String, ByRef Foutmelding As String) As Boolean
-        Return Administratie.Voer(Foutmelding, Sub() Administratie.Logout(PartnerKey, Omgevingscode, SessionId))
     End Function
 
     <WebMethod()>
@@ -90,10 +75,5 @@ Public Class Ws1Xml
     <WebMethod()>
     Public Function DeleteStamtabelRecord(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByVal SessionId As String, ByVal Mutatie As String, ByRef Foutmelding As String) As Boolean
         Return Administratie.Voer(Foutmelding, Sub() Administratie.Van(PartnerKey, Omgevingscode, SessionId).DeleteStamtabelRecord(Lees(Mutatie)))
-    End Function
-
-    <WebMethod()>
-    Public Function CheckConnection() As Boolean
-        Return True
     End Function
 End Class
