@@ -400,6 +400,74 @@ Partial Public Class Form1
                 Dim datstop As Date = Now
 
                 MsgBox(DateDiff(DateInterval.Second, datstart, datstop))
+            Case "XML", "API"
+                BoekJournaalpostXmlApi(Paysaldoproposal)
+
+        End Select
+
+    End Sub
+
+    Private Sub btnMeerdereJournaalposten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeerdereJournaalposten.Click
+
+        '---Geen sessieid voorhanden
+        If String.IsNullOrEmpty(Me.txtSessionId.Text) Then
+            MsgBox("SessionId is leeg.")
+            Exit Sub
+        End If
+
+        ' Clear the previous key and disable the follow-up controls before booking, so they never
+        ' point at an older entry.
+        Me.txtPrimarykey.Text = ""
+        Me.txtOmschr.Enabled = False
+        Me.btnPasJournaalpostAan.Enabled = False
+        Me.btnDeleteJournaalpost.Enabled = False
+
+        Dim ws1 As New GarneBex.GarneBexService
+        Dim errorstring As String = ""
+        Dim response As New DataSet
+
+        Dim Paysaldoproposal As DataSet = TweeJournaalposten()
+
+        Dim primarykeys() As String
+        '#################################################################################################################
+
+        If chkdigdos.Checked = True Then
+            Dim aref As DataTable = Paysaldoproposal.Tables.Add
+            aref.TableName = "DIGDOS"
+            aref.Columns.Add("FILE", GetType(Byte()))
+
+            Dim vernautorow As DataRow
+            vernautorow = aref.NewRow()
+
+            'bestand
+            Dim currdir As String = Environment.CurrentDirectory
+            ' Two levels up to reach voorbeeldbijlage.pdf, then back to the saved directory right
+            ' after reading.
+            ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
+            ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
+            vernautorow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
+            ChDir(currdir)
+
+            aref.Rows.Add(vernautorow)
+        End If
+
+        ' Both rows go in one call, so primarykeys is expected to hold one key per booked row.
+        If ws1.CreateJournaalpost(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, Paysaldoproposal, primarykeys, errorstring) = False Then
+            MsgBox("Journaalposten boeken mislukt: " & errorstring)
+            Exit Sub
+        Else
+            MsgBox("Journaalposten geboekt: " & primarykeys.Length.ToString & " regels.")
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Books the entry through the XML service or the API, as combometh says, and shows the key and
+    ''' FACT of what was stored.
+    ''' </summary>
+    Private Sub BoekJournaalpostXmlApi(ByVal Paysaldoproposal As DataSet)
+
+        Select Case combometh.SelectedItem
             Case "XML"
 
                 Dim ws1 As New ws1_xml.ws1_xml
@@ -508,8 +576,9 @@ Partial Public Class Form1
                             Else
 
                                 ' The keys are taken from the PRIMARYKEYS table in the response.
-                                ReDim primarykeys(0)
+                                ReDim primarykeys(-1)
                                 For Each row As DataRow In result.Tables("PRIMARYKEYS").Rows
+                                    ReDim Preserve primarykeys(primarykeys.Length)
                                     primarykeys(primarykeys.Length - 1) = row("PRIMARYKEY")
                                 Next
 
@@ -553,34 +622,16 @@ Partial Public Class Form1
 
                 End Try
 
-
         End Select
 
     End Sub
 
-    Private Sub btnMeerdereJournaalposten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeerdereJournaalposten.Click
-
-        '---Geen sessieid voorhanden
-        If String.IsNullOrEmpty(Me.txtSessionId.Text) Then
-            MsgBox("SessionId is leeg.")
-            Exit Sub
-        End If
-
-        ' Clear the previous key and disable the follow-up controls before booking, so they never
-        ' point at an older entry.
-        Me.txtPrimarykey.Text = ""
-        Me.txtOmschr.Enabled = False
-        Me.btnPasJournaalpostAan.Enabled = False
-        Me.btnDeleteJournaalpost.Enabled = False
-
-        Dim ws1 As New GarneBex.GarneBexService
-        Dim errorstring As String = ""
-        Dim response As New DataSet
+    ''' <summary>
+    ''' The two-row entry (uitsplitsing) that both "2 journaalposten" buttons book.
+    ''' </summary>
+    Private Function TweeJournaalposten() As DataSet
 
         Dim Paysaldoproposal As New DataSet
-
-        Dim primarykeys() As String
-        '#################################################################################################################
 
         'basisrubriek creeren
         Dim paysaldoproposaltable As DataTable = Paysaldoproposal.Tables.Add
@@ -622,33 +673,19 @@ Partial Public Class Form1
         paysaldoproposalrow("FACT") = 0
         paysaldoproposaltable.Rows.Add(paysaldoproposalrow)
 
-        If chkdigdos.Checked = True Then
-            Dim aref As DataTable = Paysaldoproposal.Tables.Add
-            aref.TableName = "DIGDOS"
-            aref.Columns.Add("FILE", GetType(Byte()))
+        Return Paysaldoproposal
 
-            Dim vernautorow As DataRow
-            vernautorow = aref.NewRow()
+    End Function
 
-            'bestand
-            Dim currdir As String = Environment.CurrentDirectory
-            ' Two levels up to reach voorbeeldbijlage.pdf, then back to the saved directory right
-            ' after reading.
-            ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
-            ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
-            vernautorow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
-            ChDir(currdir)
+    Private Sub btnMeerdereJournaalpostenAPI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeerdereJournaalpostenAPI.Click
 
-            aref.Rows.Add(vernautorow)
-        End If
-
-        ' Both rows go in one call, so primarykeys is expected to hold one key per booked row.
-        If ws1.CreateJournaalpost(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, Paysaldoproposal, primarykeys, errorstring) = False Then
-            MsgBox("Journaalposten boeken mislukt: " & errorstring)
+        '---Geen sessieid voorhanden
+        If String.IsNullOrEmpty(Me.txtSessionId.Text) Then
+            MsgBox("SessionId is leeg.")
             Exit Sub
-        Else
-            MsgBox("Journaalposten geboekt: " & primarykeys.Length.ToString & " regels.")
         End If
+
+        BoekJournaalpostXmlApi(TweeJournaalposten())
 
     End Sub
 

@@ -501,4 +501,208 @@ Partial Public Class Form1
         datagrid_proefsaldi.DataSource = ResultPeriodeSaldoDataset.Tables("PERIODESALDI")
     End Sub
 
+    ''' <summary>
+    ''' Runs GetStamtabelRecords through the method chosen in combometh, with one selection row built
+    ''' from these values (MUTDATE_VA only when it is filled), the way Button19_Click does it in its
+    ''' three branches. Returns the reply with its DATA and METADATA tables, or Nothing after showing
+    ''' the failure.
+    ''' </summary>
+    Private Function HaalStamtabelRecords(ByVal tabel As String, ByVal selectfields As String, ByVal wherefields As String, ByVal whereoperators As String, ByVal wherevalues As String, ByVal orderby As String, ByVal mutdate_va As String) As DataSet
+        If String.IsNullOrEmpty(txtSessionId.Text) Then
+            MsgBox("SessionId is leeg.")
+            Return Nothing
+        End If
+
+        Dim dt As New DataTable
+        dt.Columns.Add("TABLE", GetType(String)).DefaultValue = tabel
+        dt.Columns.Add("SELECTFIELDS", GetType(String)).DefaultValue = selectfields
+        dt.Columns.Add("WHEREFIELDS", GetType(String)).DefaultValue = wherefields
+        dt.Columns.Add("WHEREOPERATORS", GetType(String)).DefaultValue = whereoperators
+        dt.Columns.Add("WHEREVALUES", GetType(String)).DefaultValue = wherevalues
+        dt.Columns.Add("ORDERBY", GetType(String)).DefaultValue = orderby
+        dt.Columns.Add("MAXRESULT", GetType(Integer)).DefaultValue = 0
+        dt.Columns.Add("PAGESIZE", GetType(Integer)).DefaultValue = 0
+        dt.Columns.Add("SELECTPAGE", GetType(Integer)).DefaultValue = 0
+        If Not String.IsNullOrEmpty(mutdate_va) Then dt.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = mutdate_va
+        dt.Rows.Add(dt.NewRow)
+        Dim selectie As New DataSet
+        selectie.Tables.Add(dt)
+        Dim sw As New StringWriter()
+        selectie.WriteXml(sw)
+
+        Dim ds As New DataSet
+        Select Case combometh.SelectedItem
+            Case "SOAP"
+                Dim ws1 As New GarneBex.GarneBexService
+                Dim ws1retval As String = ""
+                If Not ws1.GetStamtabelRecords(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, selectie, ds, ws1retval) Then
+                    MsgBox("GetStamtabelRecords mislukt: " & ws1retval)
+                    Return Nothing
+                End If
+            Case "XML"
+                Dim ws1X As New ws1_xml.ws1_xml
+                Dim xmlretval As String = ""
+                Dim ws1retval As String = ""
+                If Not ws1X.GetStamtabelRecords(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, sw.ToString(), xmlretval, ws1retval) Then
+                    MsgBox("XML-GetStamTabelRecords mislukt: " & ws1retval)
+                    Return Nothing
+                End If
+                ds.ReadXml(New XmlTextReader(New StringReader(xmlretval)) With {.XmlResolver = Nothing})
+            Case "API"
+                Dim ParDataslummen As New NameValueCollection
+                ParDataslummen.Add("partnerkey", txtPartnerKey.Text)
+                ParDataslummen.Add("omgevingscode", txtOmgevingsCode.Text)
+                ParDataslummen.Add("ACTIE", "GETSTAMTABELRECORDS")
+                ParDataslummen.Add("SESSIONID", txtSessionId.Text)
+                ParDataslummen.Add("SELECTIE", sw.ToString())
+                Try
+                    Using wc As New System.Net.WebClient
+                        Dim responsebody As String = System.Text.Encoding.UTF8.GetString(wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", ParDataslummen))
+                        Try
+                            ds.ReadXml(New XmlTextReader(New StringReader(responsebody)) With {.XmlResolver = Nothing})
+                            If ds.Tables.Contains("ERROR") Then
+                                MsgBox("GetStamtabelrecords mislukt: " + ds.Tables("ERROR").Rows(0).Item("MESSAGE"))
+                                Return Nothing
+                            End If
+                        Catch ex As Exception
+                            MsgBox("return waarde is geen geldige XML: " + ex.ToString)
+                            Return Nothing
+                        End Try
+                    End Using
+                Catch ex As Exception
+                    Return Nothing
+                End Try
+            Case Else
+                Return Nothing
+        End Select
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' Fetches one table of the Financieel tab into DataGridView1.
+    ''' </summary>
+    Private Sub ToonFinancieel(ByVal tabel As String)
+        Dim ds As DataSet = HaalStamtabelRecords(tabel, "", "", "", "", "NR", "")
+        If ds Is Nothing Then Exit Sub
+        DataGridView1.Columns.Clear()
+        DataGridView1.DataSource = ds.Tables("DATA")
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button14.Click
+        ToonFinancieel("DEB")
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button13.Click, Button4.Click
+        ToonFinancieel("CRE")
+    End Sub
+
+    Private Sub btnGetStamtabelRecords_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGetStamtabelRecords.Click
+        ToonFinancieel("GRB")
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button10.Click
+        ToonFinancieel("BETCOND")
+    End Sub
+
+    ''' <summary>
+    ''' Runs GetAdmInfo over SOAP for one TABLE, as Button5_Click does it. Returns the reply, or
+    ''' Nothing after showing the failure.
+    ''' </summary>
+    Private Function HaalAdmInfo(ByVal tabel As String) As DataSet
+        Dim GetAdmInfoSelectie As New DataSet
+        Dim ParTable As DataTable = GetAdmInfoSelectie.Tables.Add()
+        ParTable.Columns.Add("TABLE", GetType(String)).DefaultValue = tabel
+        ParTable.Rows.Add(ParTable.NewRow)
+        Dim ResultDataset As New DataSet
+        Dim errFuncms As String = ""
+        Dim wsSvc As New GarneBex.GarneBexService
+        If wsSvc.GetAdmInfo(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, GetAdmInfoSelectie, ResultDataset, errFuncms) = False Then
+            MsgBox("GetAdmInfo mislukt: " + errFuncms)
+            Return Nothing
+        End If
+        Return ResultDataset
+    End Function
+
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim grids As System.Windows.Forms.DataGridView() = {DataGridView2, DataGridView3, DataGridView5}
+        Dim tabellen As String() = {"BASALG", "PERIODEDATUMS", "PERIODEINFO"}
+        For i As Integer = 0 To tabellen.Length - 1
+            Dim ds As DataSet = HaalAdmInfo(tabellen(i))
+            If ds Is Nothing Then Exit Sub
+            grids(i).Columns.Clear()
+            grids(i).DataSource = ds.Tables(tabellen(i))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Creates a sample sales order for debtor 10000 with two lines, through the chosen method, and
+    ''' shows the new order number in txtOrdNr.
+    ''' </summary>
+    Private Sub ButtonVerkord_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonVerkord.Click
+        If String.IsNullOrEmpty(txtSessionId.Text) Then
+            MsgBox("SessionId is leeg.")
+            Exit Sub
+        End If
+
+        Dim Verkooporder As New DataSet
+        Dim kop As DataTable = Verkooporder.Tables.Add
+        kop.TableName = "VRKORD"
+        kop.Columns.Add("DEB", GetType(Integer)).DefaultValue = 10000
+        kop.Columns.Add("OMSCHR", GetType(String)).DefaultValue = "Voorbeeld verkooporder"
+        kop.Rows.Add(kop.NewRow)
+        Dim regels As DataTable = Verkooporder.Tables.Add
+        regels.TableName = "VRKORDREG"
+        regels.Columns.Add("ART", GetType(String))
+        regels.Columns.Add("AANTAL", GetType(Integer))
+        regels.Rows.Add("00011-009", 2)
+        regels.Rows.Add("W001", 1)
+        Dim sw As New StringWriter()
+        Verkooporder.WriteXml(sw)
+        Dim verkooporderxml As String = sw.ToString
+
+        Dim ordnr As Integer = 0
+        Dim errFuncms As String = ""
+        Select Case combometh.SelectedItem
+            Case "SOAP"
+                Dim wsSvc As New GarneBex.GarneBexService
+                If wsSvc.CreateVerkoopOrder(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, Verkooporder, ordnr, errFuncms) = False Then
+                    MsgBox("Verkooporder aanmaken mislukt: " + errFuncms)
+                    Exit Sub
+                End If
+                txtOrdNr.Text = ordnr.ToString
+            Case "XML"
+                Dim wsSvc As New ws1_xml.ws1_xml
+                If wsSvc.CreateVerkoopOrder(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, verkooporderxml, ordnr, errFuncms) = False Then
+                    MsgBox("Verkooporder aanmaken mislukt: " + errFuncms)
+                    Exit Sub
+                End If
+                txtOrdNr.Text = ordnr.ToString
+            Case "API"
+                Dim ParDataslummen As New NameValueCollection
+                ParDataslummen.Add("partnerkey", txtPartnerKey.Text)
+                ParDataslummen.Add("omgevingscode", txtOmgevingsCode.Text)
+                ParDataslummen.Add("ACTIE", "CREATEVERKOOPORDER")
+                ParDataslummen.Add("SESSIONID", txtSessionId.Text)
+                ParDataslummen.Add("VERKOOPORDER", verkooporderxml)
+                Try
+                    Using wc As New System.Net.WebClient
+                        Dim responsebody As String = System.Text.Encoding.UTF8.GetString(wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", ParDataslummen))
+                        Dim ResultDataset As New DataSet
+                        Try
+                            ResultDataset.ReadXml(New XmlTextReader(New StringReader(responsebody)) With {.XmlResolver = Nothing})
+                            If ResultDataset.Tables.Contains("ERROR") Then
+                                MsgBox("Verkooporder aanmaken mislukt: " + ResultDataset.Tables("ERROR").Rows(0).Item("MESSAGE"))
+                                Exit Sub
+                            End If
+                            txtOrdNr.Text = ResultDataset.Tables("VRKORD").Rows(0).Item("ORDNR")
+                        Catch ex As Exception
+                            MsgBox("return waarde is geen geldige XML: " + ex.ToString)
+                            Exit Sub
+                        End Try
+                    End Using
+                Catch ex As Exception
+                End Try
+        End Select
+    End Sub
+
 End Class

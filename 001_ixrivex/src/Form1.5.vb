@@ -533,4 +533,112 @@ Partial Public Class Form1
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Fetches a table for the Artikelen tab through HaalStamtabelRecords, with MUTDATE_VA from
+    ''' CheckBox1 and DateTimePicker1 as Button11_Click sends it.
+    ''' </summary>
+    Private Function HaalArtikelData(ByVal tabel As String, ByVal selectfields As String, ByVal wherefields As String, ByVal whereoperators As String, ByVal wherevalues As String, ByVal orderby As String) As DataSet
+        Dim DATA_NAAR_VA As String = ""
+        If CheckBox1.Checked Then
+            DATA_NAAR_VA = DateTimePicker1.Value
+        End If
+        Return HaalStamtabelRecords(tabel, selectfields, wherefields, whereoperators, wherevalues, orderby, DATA_NAAR_VA)
+    End Function
+
+    ''' <summary>
+    ''' Shows all fields of the selected rows of a table in DataGridViewArt, with the counts in
+    ''' LabelArt as Button12_Click sets them.
+    ''' </summary>
+    Private Sub ToonArtikelData(ByVal tabel As String, ByVal wherefields As String, ByVal whereoperators As String, ByVal wherevalues As String, ByVal orderby As String)
+        Dim ds As DataSet = HaalArtikelData(tabel, "", wherefields, whereoperators, wherevalues, orderby)
+        If ds Is Nothing Then Exit Sub
+        DataGridViewArt.Columns.Clear()
+        DataGridViewArt.DataSource = ds.Tables("DATA")
+        If ds.Tables("METADATA").Rows(0).Item("RECORDCOUNT") = 0 Then
+            LabelArt.Text = "Totaal aantal records: " + ds.Tables("METADATA").Rows(0).Item("RECORDCOUNT").ToString
+        Else
+            LabelArt.Text = "Aantal records op pagina: " + ds.Tables("DATA").Rows.Count.ToString + ". Totaal aantal records: " + ds.Tables("METADATA").Rows(0).Item("RECORDCOUNT").ToString + ", aantal pages: " + ds.Tables("METADATA").Rows(0).Item("TOTALPAGES").ToString
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Articles (CATEGORIE A), werksoorten (CATEGORIE W) or both, as ComboBoxArtCategorie says.
+    ''' </summary>
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Select Case ComboBoxArtCategorie.SelectedItem
+            Case "Artikelen"
+                ToonArtikelData("ART", "CATEGORIE", "=", "A", "NR")
+            Case "Werksoorten"
+                ToonArtikelData("ART", "CATEGORIE", "=", "W", "NR")
+            Case Else
+                ToonArtikelData("ART", "", "", "", "NR")
+        End Select
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        ToonArtikelData("ARTGRP", "", "", "", "NR")
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        ToonArtikelData("ARTVRD", "", "", "", "ART")
+    End Sub
+
+    Private Sub btnPrijs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrijs.Click
+        ToonArtikelData("PRIJS", "", "", "", "ART")
+    End Sub
+
+    Private Sub btnPrijslst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrijslst.Click
+        ToonArtikelData("PRIJSLST", "", "", "", "NR")
+    End Sub
+
+    Private Sub btnCnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCnt.Click
+        ToonArtikelData("CNT", "", "", "", "NR")
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        ToonArtikelData("INKORDKOP", "", "", "", "ORDNR")
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        ToonArtikelData("INKORDREG", "", "", "", "ORDNR" + TAB + "RG")
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        ToonArtikelData("ARTLINK", "", "", "", "ART")
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        ToonArtikelData("ARTMAG", "", "", "", "ART")
+    End Sub
+
+    ''' <summary>
+    ''' Shows the first image of the article selected in DataGridViewArt (after Ophalen artikelen)
+    ''' in PictureBox1, and their number in Label29, as Button11_Click shows them.
+    ''' </summary>
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        If DataGridViewArt.CurrentRow Is Nothing OrElse Not DataGridViewArt.Columns.Contains("NR") Then
+            MsgBox("Selecteer eerst een artikel.")
+            Exit Sub
+        End If
+        PictureBox1.Visible = False
+        Dim ds As DataSet = HaalArtikelData("ARTAFB", "ART" + TAB + "STD" + TAB + "ZKSL", "ART", "=", DataGridViewArt.CurrentRow.Cells("NR").Value.ToString, "ART")
+        If ds Is Nothing Then Exit Sub
+        Label29.Text = "Aantal afbeeldingen: " + ds.Tables("METADATA").Rows(0).Item("RECORDCOUNT")
+        If ds.Tables("DATA").Rows.Count > 0 Then
+            PictureBox1.Visible = True
+            Dim stream As New MemoryStream(Convert.FromBase64String(ds.Tables("DATA").Rows(0).Item("AFBEELDING").ToString))
+            PictureBox1.Image = System.Drawing.Image.FromStream(stream)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The free stock per article, through GetAdmInfo over SOAP.
+    ''' </summary>
+    Private Sub btn_TotvrijeVoorraad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_TotvrijeVoorraad.Click
+        Dim ds As DataSet = HaalAdmInfo("TOTAALVRIJEVOORRAAD")
+        If ds Is Nothing Then Exit Sub
+        DataGridViewArt.Columns.Clear()
+        DataGridViewArt.DataSource = ds.Tables("TOTAALVRIJEVOORRAAD")
+    End Sub
 End Class

@@ -337,8 +337,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Creates a sample INCMANDAAT record for debtor 10000, using the same METADATA and DATA layout
-    ''' as Button20_Click.
+    ''' Creates a sample INCMANDAAT record for the debtor typed in TextBox1 (Deb.Nr.), using the same
+    ''' METADATA and DATA layout as Button20_Click.
     ''' </summary>
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
 
@@ -359,8 +359,8 @@ Partial Public Class Form1
 
         Dim dt_Data As DataTable = ds.Tables.Add()
         dt_Data.TableName = "DATA"
-        ' DEB is the only data field sent, and it goes out as the string "10000".
-        dt_Data.Columns.Add("DEB", GetType(String)).DefaultValue = "10000"
+        ' DEB is the only data field sent, and it goes out as the text typed in TextBox1.
+        dt_Data.Columns.Add("DEB", GetType(String)).DefaultValue = TextBox1.Text
         Dim dr_Data As DataRow = dt_Data.NewRow
         dt_Data.Rows.Add(dr_Data)
 

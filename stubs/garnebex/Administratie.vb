@@ -197,7 +197,11 @@ Public Class Administratie
             Dim waarde As Object = bron(kolom)
             If TypeOf waarde Is Byte() AndAlso soort Is GetType(String) Then waarde = Convert.ToBase64String(CType(waarde, Byte()))
             If Tekst(waarde) = "" AndAlso soort IsNot GetType(String) Then waarde = DBNull.Value
-            doel(kolom.ColumnName) = waarde
+            Try
+                doel(kolom.ColumnName) = waarde
+            Catch ex As ArgumentException
+                Throw New GarnebexFout("Ongeldige waarde " & Tekst(waarde) & " voor veld " & kolom.ColumnName & ".")
+            End Try
         Next
     End Sub
 
