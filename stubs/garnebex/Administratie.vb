@@ -205,6 +205,12 @@ Public Class Administratie
         Next
     End Sub
 
+    Private Shared Sub Voeg(ByVal bron As DataRow, ByVal doel As DataTable)
+        Dim nieuw As DataRow = doel.NewRow()
+        Kopieer(bron, nieuw)
+        doel.Rows.Add(nieuw)
+    End Sub
+
     ''' <summary>
     ''' The rows of tabel that meet the selection row: WHEREFIELDS, WHEREOPERATORS and WHEREVALUES
     ''' (tab-separated, matched by position, empty entries mean no condition), MUTDATE_VA (MUTDATE on
@@ -452,20 +458,43 @@ Public Class Administratie
         End SyncLock
     End Function
 
-    ''' <summary>Stores every table of the order with a new ORDNR on each row, and returns it.</summary>
+    ''' <summary>Stores every table of the order (VRKORD, VRKORDREG) with a new ORDNR on each row, and returns it.</summary>
     Public Function CreateVerkoopOrder(ByVal verkooporder As DataSet) As Integer
+        Return CInt(VoegKopToe(verkooporder, "VRKORD", "ORDNR"))
+    End Function
+
+    ''' <summary>Stores every table of the contract (VRKCTR, VRKCTRREG) with a new ONDERHCTR on each row, and returns it.</summary>
+    Public Function CreateVerkoopContract(ByVal contracten As DataSet) As String
+        Return VoegKopToe(contracten, "VRKCTR", "ONDERHCTR")
+    End Function
+
+    Private Function VoegKopToe(ByVal tabellen As DataSet, ByVal koptabel As String, ByVal sleutelveld As String) As String
         SyncLock data
-            Dim ordnr As Integer = VolgendNummer(Rijen(data.Tables("VRKORD")), "ORDNR")
-            For Each bron As DataTable In verkooporder.Tables
-                If Not bron.Columns.Contains("ORDNR") Then bron.Columns.Add("ORDNR", GetType(Integer))
+            Dim sleutel As Integer = VolgendNummer(Rijen(TabelVan(koptabel)), sleutelveld)
+            For Each bron As DataTable In tabellen.Tables
+                If Not bron.Columns.Contains(sleutelveld) Then bron.Columns.Add(sleutelveld, GetType(Integer))
                 For Each r As DataRow In bron.Rows
-                    r("ORDNR") = ordnr
-                    Kopieer(r, TabelVan(bron.TableName).Rows.Add())
+                    r(sleutelveld) = sleutel
+                    Voeg(r, TabelVan(bron.TableName))
                 Next
             Next
-            Return ordnr
+            Return sleutel.ToString()
         End SyncLock
     End Function
+
+    ''' <summary>Adds the rows of the first table as lines to tabelnaam; each must name an existing koptabel record.</summary>
+    Public Sub VoegRegelsToe(ByVal regels As DataSet, ByVal tabelnaam As String, ByVal koptabel As String, ByVal sleutelveld As String)
+        SyncLock data
+            Dim bron As DataTable = regels.Tables(0)
+            For Each r As DataRow In bron.Rows
+                Dim sleutel As Object = If(bron.Columns.Contains(sleutelveld), r(sleutelveld), "")
+                If Rij(TabelVan(koptabel), sleutelveld, sleutel) Is Nothing Then Throw New GarnebexFout("Record met " & sleutelveld & " " & Tekst(sleutel) & " bestaat niet in tabel " & koptabel & ".")
+            Next
+            For Each r As DataRow In bron.Rows
+                Voeg(r, TabelVan(tabelnaam))
+            Next
+        End SyncLock
+    End Sub
 
 #End Region
 

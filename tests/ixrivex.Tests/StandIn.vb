@@ -4,14 +4,15 @@ Imports System.Net.Sockets
 Imports System.Threading
 
 ''' <summary>
-''' Starts the garnebex stand-in (stubs/garnebex) on port 8095 with a fresh store for each test,
-''' points the program's service addresses at it, and stops it afterwards.
+''' Starts the garnebex stand-in (stubs/garnebex) with a fresh store for each test, on the port
+''' that the test project names in Poort, and stops it afterwards.
 ''' </summary>
-Public Class StandIn
+Partial Public Class StandIn
     Implements IDisposable
 
     Friend Const PartnerKey As String = "abcdefghijklmnopqrstuvwxyz"
     Friend Const Omgevingscode As String = "00000"
+    Friend Shared ReadOnly Adres As String = "http://127.0.0.1:" & Poort & "/"
     Private ReadOnly proces As Process
 
     ''' <summary>The root of the repository.</summary>
@@ -25,18 +26,17 @@ Public Class StandIn
         End Get
     End Property
 
+    ''' <summary>Points the service addresses of the code under test at the stand-in.</summary>
+    Partial Private Sub WijsAdressen()
+    End Sub
+
     Public Sub New()
-        ' Mono reads application settings beside the entry assembly, which a test domain lacks:
-        ' point every service address of the program at the stand-in here.
-        For Each instelling As Configuration.SettingsProperty In ixrivex.My.MySettings.Default.Properties
-            Dim adres As New Uri(CStr(ixrivex.My.MySettings.Default(instelling.Name)))
-            ixrivex.My.MySettings.Default(instelling.Name) = "http://127.0.0.1:8095/" & adres.Segments.Last()
-        Next
+        WijsAdressen()
         Dim exe As String = Path.Combine(Wortel, "stubs", "garnebex", "bin", "garnebex.exe")
-        proces = Process.Start(New ProcessStartInfo("mono", """" & exe & """ 8095") With {.UseShellExecute = False})
+        proces = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & Poort) With {.UseShellExecute = False})
         For poging As Integer = 1 To 100
             Try
-                Using verbinding As New TcpClient("127.0.0.1", 8095)
+                Using verbinding As New TcpClient("127.0.0.1", Poort)
                 End Using
                 Exit For
             Catch ex As SocketException
@@ -44,20 +44,6 @@ Public Class StandIn
             End Try
         Next
     End Sub
-
-    ''' <summary>The rows of a table as the store holds them, read through the program's own SOAP proxy.</summary>
-    Friend Shared Function Records(ByVal tabel As String) As DataTable
-        Dim ws1 As New GarneBex.GarneBexService
-        Dim sessie As String = "", fout As String = ""
-        ws1.Login(PartnerKey, Omgevingscode, sessie, fout)
-        Dim selectie As New DataSet
-        selectie.Tables.Add().Columns.Add("TABLE", GetType(String)).DefaultValue = tabel
-        selectie.Tables(0).Rows.Add()
-        Dim uit As New DataSet
-        Assert.True(ws1.GetStamtabelRecords(PartnerKey, Omgevingscode, sessie, selectie, uit, fout), fout)
-        ws1.Logout(PartnerKey, Omgevingscode, sessie, fout)
-        Return uit.Tables("DATA")
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         proces.Kill()

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" Class="garnebex.Ws1Json, garnebex" %>
