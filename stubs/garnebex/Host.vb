@@ -67,6 +67,10 @@ Friend Class Verzoek
         Return context.Request.HttpMethod
     End Function
 
+    Public Overrides Function GetLocalPort() As Integer
+        Return context.Request.LocalEndPoint.Port
+    End Function
+
     Public Overrides Function GetKnownRequestHeader(ByVal index As Integer) As String
         Return context.Request.Headers(GetKnownRequestHeaderName(index))
     End Function
