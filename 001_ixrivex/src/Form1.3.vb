@@ -386,8 +386,7 @@ Partial Public Class Form1
                     Try
                         Using wb As New WebClient
                             ' api call uitvoeren
-                            ' hier wordt HTTPS gebruikt. HTTPS is de veilige versie van HTTP.
-                            ' everything going into or out of an SSL-protected web server is encrypted. 
+                            ' het adres van de API staat in de instelling ixrivex_ws1_api (App.config)
                             Dim response As Byte() = wb.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
 
                             ' return waarde op het scherm tonen
