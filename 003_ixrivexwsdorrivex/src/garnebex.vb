@@ -821,11 +821,8 @@ Public Delegate Sub CheckConnectionCompletedEventHandler(ByVal sender As Object,
 Public Class CheckConnectionCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -840,11 +837,8 @@ Public Delegate Sub GetStamtabelRecordsCompletedEventHandler(ByVal sender As Obj
 Public Class GetStamtabelRecordsCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -859,11 +853,8 @@ Public Delegate Sub GetAdmInfoCompletedEventHandler(ByVal sender As Object, ByVa
 Public Class GetAdmInfoCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -878,11 +869,8 @@ Public Delegate Sub KeepSessionCompletedEventHandler(ByVal sender As Object, ByV
 Public Class KeepSessionCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -897,11 +885,8 @@ Public Delegate Sub CreateJournaalPostCompletedEventHandler(ByVal sender As Obje
 Public Class CreateJournaalPostCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -916,11 +901,8 @@ Public Delegate Sub CreateVerkooporderCompletedEventHandler(ByVal sender As Obje
 Public Class CreateVerkooporderCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -935,11 +917,8 @@ Public Delegate Sub DeleteVerkooporderCompletedEventHandler(ByVal sender As Obje
 Public Class DeleteVerkooporderCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -954,11 +933,8 @@ Public Delegate Sub CreateVerkooporderRegelCompletedEventHandler(ByVal sender As
 Public Class CreateVerkooporderRegelCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -973,11 +949,8 @@ Public Delegate Sub UpdateVerkooporderRegelCompletedEventHandler(ByVal sender As
 Public Class UpdateVerkooporderRegelCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -992,11 +965,8 @@ Public Delegate Sub DeleteVerkooporderRegelCompletedEventHandler(ByVal sender As
 Public Class DeleteVerkooporderRegelCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -1011,11 +981,8 @@ Public Delegate Sub CreateVerkoopContractCompletedEventHandler(ByVal sender As O
 Public Class CreateVerkoopContractCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -1030,11 +997,8 @@ Public Delegate Sub DeleteVerkoopContractCompletedEventHandler(ByVal sender As O
 Public Class DeleteVerkoopContractCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -1049,11 +1013,8 @@ Public Delegate Sub CreateVerkoopContractRegelCompletedEventHandler(ByVal sender
 Public Class CreateVerkoopContractRegelCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -1068,11 +1029,8 @@ Public Delegate Sub UpdateVerkoopContractRegelCompletedEventHandler(ByVal sender
 Public Class UpdateVerkoopContractRegelCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -1087,11 +1045,8 @@ Public Delegate Sub DeleteVerkoopContractRegelCompletedEventHandler(ByVal sender
 Public Class DeleteVerkoopContractRegelCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -1106,11 +1061,8 @@ Public Delegate Sub CreateStamTabelRecordCompletedEventHandler(ByVal sender As O
 Public Class CreateStamTabelRecordCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -1125,11 +1077,8 @@ Public Delegate Sub UpdateJournaalPostCompletedEventHandler(ByVal sender As Obje
 Public Class UpdateJournaalPostCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -1144,11 +1093,8 @@ Public Delegate Sub DeleteJournaalpostCompletedEventHandler(ByVal sender As Obje
 Public Class DeleteJournaalpostCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -1163,11 +1109,8 @@ Public Delegate Sub UpdateStamTabelRecordCompletedEventHandler(ByVal sender As O
 Public Class UpdateStamTabelRecordCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -1182,11 +1125,8 @@ Public Delegate Sub DeleteStamTabelRecordCompletedEventHandler(ByVal sender As O
 Public Class DeleteStamTabelRecordCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -1201,10 +1141,7 @@ Public Delegate Sub RunActieCompletedEventHandler(ByVal sender As Object, ByVal 
 Public Class RunActieCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class

@@ -586,11 +586,8 @@ Public Delegate Sub LoginCompletedEventHandler(ByVal sender As Object, ByVal e A
 Public Class LoginCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -605,11 +602,8 @@ Public Delegate Sub KeepSessionCompletedEventHandler(ByVal sender As Object, ByV
 Public Class KeepSessionCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -624,11 +618,8 @@ Public Delegate Sub LogoutCompletedEventHandler(ByVal sender As Object, ByVal e 
 Public Class LogoutCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -643,11 +634,8 @@ Public Delegate Sub GetStamtabelRecordsCompletedEventHandler(ByVal sender As Obj
 Public Class GetStamtabelRecordsCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -662,11 +650,8 @@ Public Delegate Sub GetAdmInfoCompletedEventHandler(ByVal sender As Object, ByVa
 Public Class GetAdmInfoCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -681,11 +666,8 @@ Public Delegate Sub CreateJournaalpostCompletedEventHandler(ByVal sender As Obje
 Public Class CreateJournaalpostCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -700,11 +682,8 @@ Public Delegate Sub CreateVerkoopOrderCompletedEventHandler(ByVal sender As Obje
 Public Class CreateVerkoopOrderCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -719,11 +698,8 @@ Public Delegate Sub CreateStamTabelRecordCompletedEventHandler(ByVal sender As O
 Public Class CreateStamTabelRecordCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -738,11 +714,8 @@ Public Delegate Sub UpdateJournaalpostCompletedEventHandler(ByVal sender As Obje
 Public Class UpdateJournaalpostCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -757,11 +730,8 @@ Public Delegate Sub DeleteJournaalpostCompletedEventHandler(ByVal sender As Obje
 Public Class DeleteJournaalpostCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -776,11 +746,8 @@ Public Delegate Sub UpdateStamtabelRecordCompletedEventHandler(ByVal sender As O
 Public Class UpdateStamtabelRecordCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -795,11 +762,8 @@ Public Delegate Sub DeleteStamtabelRecordCompletedEventHandler(ByVal sender As O
 Public Class DeleteStamtabelRecordCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class
 
@@ -814,10 +778,7 @@ Public Delegate Sub CheckConnectionCompletedEventHandler(ByVal sender As Object,
 Public Class CheckConnectionCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
-    Private results() As Object
-    
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
         MyBase.New(exception, cancelled, userState)
-        Me.results = results
     End Sub
 End Class

@@ -678,11 +678,8 @@ Namespace GarneBex
     Public Class GetURLCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -697,11 +694,8 @@ Namespace GarneBex
     Public Class LoginCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -716,11 +710,8 @@ Namespace GarneBex
     Public Class Login2CompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -735,11 +726,8 @@ Namespace GarneBex
     Public Class KeepSessionCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -754,11 +742,8 @@ Namespace GarneBex
     Public Class LogoutCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -773,11 +758,8 @@ Namespace GarneBex
     Public Class GetStamtabelRecordsCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -792,11 +774,8 @@ Namespace GarneBex
     Public Class GetAdmInfoCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -811,11 +790,8 @@ Namespace GarneBex
     Public Class CreateJournaalpostCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -830,11 +806,8 @@ Namespace GarneBex
     Public Class CreateVerkoopOrderCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -849,11 +822,8 @@ Namespace GarneBex
     Public Class CreateStamTabelRecordCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -868,11 +838,8 @@ Namespace GarneBex
     Public Class UpdateJournaalpostCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -887,11 +854,8 @@ Namespace GarneBex
     Public Class DeleteJournaalpostCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -906,11 +870,8 @@ Namespace GarneBex
     Public Class UpdateStamtabelRecordCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -925,11 +886,8 @@ Namespace GarneBex
     Public Class DeleteStamtabelRecordCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -944,11 +902,8 @@ Namespace GarneBex
     Public Class CheckConnectionCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
 End Namespace

@@ -582,11 +582,8 @@ Namespace ws1_xml
     Public Class LoginCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -601,11 +598,8 @@ Namespace ws1_xml
     Public Class KeepSessionCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -620,11 +614,8 @@ Namespace ws1_xml
     Public Class LogoutCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -639,11 +630,8 @@ Namespace ws1_xml
     Public Class GetStamtabelRecordsCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -658,11 +646,8 @@ Namespace ws1_xml
     Public Class GetAdmInfoCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -677,11 +662,8 @@ Namespace ws1_xml
     Public Class CreateJournaalpostCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -696,11 +678,8 @@ Namespace ws1_xml
     Public Class CreateVerkoopOrderCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -715,11 +694,8 @@ Namespace ws1_xml
     Public Class CreateStamTabelRecordCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -734,11 +710,8 @@ Namespace ws1_xml
     Public Class UpdateJournaalpostCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -753,11 +726,8 @@ Namespace ws1_xml
     Public Class DeleteJournaalpostCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -772,11 +742,8 @@ Namespace ws1_xml
     Public Class UpdateStamtabelRecordCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -791,11 +758,8 @@ Namespace ws1_xml
     Public Class DeleteStamtabelRecordCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -810,11 +774,8 @@ Namespace ws1_xml
     Public Class CheckConnectionCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
 End Namespace

@@ -837,11 +837,8 @@ Namespace ws_dorrivex
     Public Class CheckConnectionCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -856,11 +853,8 @@ Namespace ws_dorrivex
     Public Class GetStamtabelRecordsCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -875,11 +869,8 @@ Namespace ws_dorrivex
     Public Class GetAdmInfoCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -894,11 +885,8 @@ Namespace ws_dorrivex
     Public Class KeepSessionCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -913,11 +901,8 @@ Namespace ws_dorrivex
     Public Class CreateJournaalPostCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -932,11 +917,8 @@ Namespace ws_dorrivex
     Public Class CreateVerkooporderCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -951,11 +933,8 @@ Namespace ws_dorrivex
     Public Class DeleteVerkooporderCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -970,11 +949,8 @@ Namespace ws_dorrivex
     Public Class CreateVerkooporderRegelCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -989,11 +965,8 @@ Namespace ws_dorrivex
     Public Class UpdateVerkooporderRegelCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1008,11 +981,8 @@ Namespace ws_dorrivex
     Public Class DeleteVerkooporderRegelCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1027,11 +997,8 @@ Namespace ws_dorrivex
     Public Class CreateVerkoopContractCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1046,11 +1013,8 @@ Namespace ws_dorrivex
     Public Class DeleteVerkoopContractCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1065,11 +1029,8 @@ Namespace ws_dorrivex
     Public Class CreateVerkoopContractRegelCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1084,11 +1045,8 @@ Namespace ws_dorrivex
     Public Class UpdateVerkoopContractRegelCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1103,11 +1061,8 @@ Namespace ws_dorrivex
     Public Class DeleteVerkoopContractRegelCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1122,11 +1077,8 @@ Namespace ws_dorrivex
     Public Class CreateStamTabelRecordCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1141,11 +1093,8 @@ Namespace ws_dorrivex
     Public Class UpdateJournaalPostCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1160,11 +1109,8 @@ Namespace ws_dorrivex
     Public Class DeleteJournaalpostCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1179,11 +1125,8 @@ Namespace ws_dorrivex
     Public Class UpdateStamTabelRecordCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1198,11 +1141,8 @@ Namespace ws_dorrivex
     Public Class DeleteStamTabelRecordCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
     
@@ -1217,11 +1157,8 @@ Namespace ws_dorrivex
     Public Class RunActieCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
-        Private results() As Object
-        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
-            Me.results = results
         End Sub
     End Class
 End Namespace
