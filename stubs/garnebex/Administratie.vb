@@ -297,19 +297,19 @@ Public Class Administratie
     End Function
 
     ''' <summary>METADATA.TABLE names the table, DATA holds the fields; returns the key of the new record.</summary>
-    Public Function CreateStamTabelRecord(ByVal stamtabel As DataSet, ByVal primarykey As String) As String
+    Public Function CreateStamTabelRecord(ByVal stamtabel As DataSet) As String
         SyncLock data
             Dim doel As DataTable = TabelVan(Tekst(stamtabel.Tables("METADATA").Rows(0)("TABLE")))
-            Return Voegtoe(doel, stamtabel.Tables("DATA").Rows(0), "NR", primarykey)
+            Return Voegtoe(doel, stamtabel.Tables("DATA").Rows(0), "NR")
         End SyncLock
     End Function
 
-    ''' <summary>Adds a record keyed by its sleutelveld: its own value, else the key passed in, else the next number.</summary>
-    Private Function Voegtoe(ByVal doel As DataTable, ByVal bron As DataRow, ByVal sleutelveld As String, ByVal sleutel As String) As String
+    ''' <summary>Adds a record keyed by its sleutelveld: its own value, else the next number of the table.</summary>
+    Private Function Voegtoe(ByVal doel As DataTable, ByVal bron As DataRow, ByVal sleutelveld As String) As String
         Dim nieuw As DataRow = doel.NewRow()
         Kopieer(bron, nieuw)
-        If Tekst(nieuw(sleutelveld)) <> "" Then sleutel = Tekst(nieuw(sleutelveld))
-        If String.IsNullOrEmpty(sleutel) Then sleutel = VolgendNummer(Rijen(doel), sleutelveld).ToString()
+        Dim sleutel As String = Tekst(nieuw(sleutelveld))
+        If sleutel = "" Then sleutel = VolgendNummer(Rijen(doel), sleutelveld).ToString()
         If Rij(doel, sleutelveld, sleutel) IsNot Nothing Then Throw New GarnebexFout("Record met " & sleutelveld & " " & sleutel & " bestaat al in tabel " & doel.TableName & ".")
         nieuw(sleutelveld) = sleutel
         doel.Rows.Add(nieuw)

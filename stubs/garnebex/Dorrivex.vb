@@ -90,8 +90,7 @@ Public Class Dorrivex
 
     <WebMethod()>
     Public Function CreateStamTabelRecord(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByVal SessionId As String, ByVal Stamtabel As DataSet, ByRef Primarykey As String, ByRef foutmelding As String) As Boolean
-        Dim sleutel As String = Primarykey
-        Return Administratie.Voer(Primarykey, foutmelding, Function() Administratie.Van(PartnerKey, Omgevingscode, SessionId).CreateStamTabelRecord(Stamtabel, sleutel))
+        Return Administratie.Voer(Primarykey, foutmelding, Function() Administratie.Van(PartnerKey, Omgevingscode, SessionId).CreateStamTabelRecord(Stamtabel))
     End Function
 
     <WebMethod()>

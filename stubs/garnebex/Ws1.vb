@@ -48,8 +48,7 @@ Public Class Ws1
 
     <WebMethod()>
     Public Function CreateStamTabelRecord(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByVal SessionId As String, ByVal Stamtabel As DataSet, ByRef Primarykey As String, ByRef Foutmelding As String) As Boolean
-        Dim sleutel As String = Primarykey
-        Return Administratie.Voer(Primarykey, Foutmelding, Function() Administratie.Van(PartnerKey, Omgevingscode, SessionId).CreateStamTabelRecord(Stamtabel, sleutel))
+        Return Administratie.Voer(Primarykey, Foutmelding, Function() Administratie.Van(PartnerKey, Omgevingscode, SessionId).CreateStamTabelRecord(Stamtabel))
     End Function
 
     <WebMethod()>

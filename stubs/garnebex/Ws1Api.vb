@@ -53,7 +53,7 @@ Public Class Ws1Api
                 Case "GETSTAMTABELRECORDS"
                     uit = Sessie().GetStamtabelRecords(Ws1Xml.Lees(veld("SELECTIE")).Tables(0))
                 Case "CREATESTAMTABELRECORD"
-                    uit.Tables.Add(Lijst("TABEL", "PRIMARYKEY", Sessie().CreateStamTabelRecord(Ws1Xml.Lees(veld("STAMTABEL")), "")))
+                    uit.Tables.Add(Lijst("TABEL", "PRIMARYKEY", Sessie().CreateStamTabelRecord(Ws1Xml.Lees(veld("STAMTABEL")))))
                 Case "UPDATESTAMTABELRECORD"
                     Sessie().UpdateStamtabelRecord(Ws1Xml.Lees(veld("MUTATIE")))
                 Case "DELETESTAMTABELRECORD"

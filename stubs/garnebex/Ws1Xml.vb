@@ -53,8 +53,7 @@ Public Class Ws1Xml
 
     <WebMethod()>
     Public Function CreateStamTabelRecord(ByVal PartnerKey As String, ByVal Omgevingscode As String, ByVal SessionId As String, ByVal Stamtabel As String, ByRef Primarykey As String, ByRef Foutmelding As String) As Boolean
-        Dim sleutel As String = Primarykey
-        Return Administratie.Voer(Primarykey, Foutmelding, Function() Administratie.Van(PartnerKey, Omgevingscode, SessionId).CreateStamTabelRecord(Lees(Stamtabel), sleutel))
+        Return Administratie.Voer(Primarykey, Foutmelding, Function() Administratie.Van(PartnerKey, Omgevingscode, SessionId).CreateStamTabelRecord(Lees(Stamtabel)))
     End Function
 
     <WebMethod()>

@@ -194,7 +194,10 @@ Public Class SoapTests
             Inloggen(form)
             form.txtZKSLNieuw.Text = "NIEUW"
             Assert.Equal({"debiteur aangemaakt, deb.nr: 10004"}, Klik(form.btnCreateNewDeb))
-            Assert.Equal("10004", form.txtDebNr.Text)
+            form.txtZKSLNieuw.Text = "TWEEDE"
+            Assert.Equal({"debiteur aangemaakt, deb.nr: 10005"}, Klik(form.btnCreateNewDeb))
+            Assert.Equal({"NIEUW", "TWEEDE"}, Records("DEB").Select("NR >= 10004", "NR").Select(Function(r) CStr(r("ZKSL"))))
+            form.txtDebNr.Text = "10004"
             form.txtDebNaam.Text = "Nieuwe naam BV"
             Assert.Equal({"Record correct aangepast."}, Klik(form.btnUpdateStamTabelRecord))
             Assert.Equal("Nieuwe naam BV", Records("DEB").Select("NR = 10004").Single()("NAAM"))
@@ -218,6 +221,7 @@ Public Class SoapTests
     Public Sub IncassoMachtiging_IsCreated()
         Using form As Form1 = NieuwForm("SOAP")
             Inloggen(form)
+            Klik(form.btnCreateNewDeb)
             Assert.Equal({"Artikel aangemaakt, nr: 1"}, Klik(form.Button21))
             Assert.Single(Records("INCMANDAAT").Rows)
         End Using

@@ -114,14 +114,17 @@ Public Class XmlApiTests
     End Sub
 
     <Theory>
-    <InlineData("XML", "debiteur aangemaakt, deb.nr: 10004")>
-    <InlineData("API", "Debiteur aangemaakt, deb.nr: 10004")>
+    <InlineData("XML", "debiteur aangemaakt, deb.nr: ")>
+    <InlineData("API", "Debiteur aangemaakt, deb.nr: ")>
     Public Sub Debiteur_CreateRenameDelete(ByVal methode As String, ByVal aangemaakt As String)
         Using form As Form1 = NieuwForm(methode)
             Inloggen(form)
             form.txtZKSLNieuw.Text = "NIEUW"
-            Assert.Equal({aangemaakt}, Klik(form.btnCreateNewDeb))
-            Assert.Equal("10004", form.txtDebNr.Text)
+            Assert.Equal({aangemaakt & "10004"}, Klik(form.btnCreateNewDeb))
+            form.txtZKSLNieuw.Text = "TWEEDE"
+            Assert.Equal({aangemaakt & "10005"}, Klik(form.btnCreateNewDeb))
+            Assert.Equal({"NIEUW", "TWEEDE"}, Records("DEB").Select("NR >= 10004", "NR").Select(Function(r) CStr(r("ZKSL"))))
+            form.txtDebNr.Text = "10004"
             form.txtDebNaam.Text = "Hernoemd"
             Assert.Equal({"Record correct aangepast."}, Klik(form.btnUpdateStamTabelRecord))
             Assert.Equal("Hernoemd", Records("DEB").Select("NR = 10004").Single()("NAAM"))
