@@ -546,6 +546,10 @@ Partial Public Class Form1
         Return HaalStamtabelRecords(tabel, selectfields, wherefields, whereoperators, wherevalues, orderby, DATA_NAAR_VA)
     End Function
 
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        DateTimePicker1.Enabled = CheckBox1.Checked
+    End Sub
+
     ''' <summary>
     ''' Shows all fields of the selected rows of a table in DataGridViewArt, with the counts in
     ''' LabelArt as Button12_Click sets them.
