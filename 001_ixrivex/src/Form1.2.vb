@@ -114,6 +114,7 @@ Partial Public Class Form1
 
                     End Using
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
 
                 End Try
 
@@ -192,6 +193,7 @@ Partial Public Class Form1
 
                         End Using
                     Catch ex As Exception
+                        MsgBox(ex.ToString)
 
                     End Try
 
@@ -280,6 +282,7 @@ Partial Public Class Form1
 
                     End Using
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
 
                 End Try
 
@@ -324,7 +327,7 @@ Partial Public Class Form1
         paysaldoproposaltable.Columns.Add("FACT", GetType(Integer)).DefaultValue = 0 '[factuurnummer]
         paysaldoproposaltable.Columns.Add("TEGREK", GetType(Integer)).DefaultValue = 4200 '[tegenrekening]
         paysaldoproposaltable.Columns.Add("BTW", GetType(Integer)).DefaultValue = 4 'over te boeken btwbedrag
-        paysaldoproposaltable.Columns.Add("BEDRBOEK", GetType(Double)).DefaultValue = "1.000,00" '[bedrag boeking]
+        paysaldoproposaltable.Columns.Add("BEDRBOEK", GetType(Double)).DefaultValue = 1000.0 '[bedrag boeking]
         paysaldoproposaltable.Columns.Add("BEDRBTW", GetType(Double)).DefaultValue = 21 'het te boeken bedraf
         ' The date is text in day-month-year form, built from the current year.
         paysaldoproposaltable.Columns.Add("DAT", GetType(String)).DefaultValue = "01-02-" & Now.Year.ToString '[datum boeking]
@@ -370,12 +373,15 @@ Partial Public Class Form1
                     ' voorbeeldbijlage.pdf. For example, a path like C:\app\bin\Debug becomes
                     ' C:\app. This requires at least two directory separators in the current
                     ' path, otherwise Substring gets -1 and throws.
-                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
-                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
-                    vernautorow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
-                    ' Restore the original current directory so later relative paths in the
-                    ' process resolve as before.
-                    ChDir(currdir)
+                    Try
+                        ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
+                        ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
+                        vernautorow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
+                    Finally
+                        ' Restore the original current directory so later relative paths in the
+                        ' process resolve as before.
+                        ChDir(currdir)
+                    End Try
 
                     aref.Rows.Add(vernautorow)
                 End If
@@ -443,10 +449,13 @@ Partial Public Class Form1
             Dim currdir As String = Environment.CurrentDirectory
             ' Two levels up to reach voorbeeldbijlage.pdf, then back to the saved directory right
             ' after reading.
-            ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
-            ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
-            vernautorow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
-            ChDir(currdir)
+            Try
+                ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
+                ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
+                vernautorow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
+            Finally
+                ChDir(currdir)
+            End Try
 
             aref.Rows.Add(vernautorow)
         End If
@@ -545,13 +554,16 @@ Partial Public Class Form1
                     Dim currdir As String = Environment.CurrentDirectory
                     ' Same two-level climb as for the SOAP attachment, and it has the same
                     ' requirement of at least two directory separators in the current directory.
-                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
-                    ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
+                    Try
+                        ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
+                        ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
 
-                    'toevoegen bijlage
-                    data.Add("FILE", System.Convert.ToBase64String(File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))))
-                    ' Put the current directory back after reading the attachment.
-                    ChDir(currdir)
+                        'toevoegen bijlage
+                        data.Add("FILE", System.Convert.ToBase64String(File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))))
+                    Finally
+                        ' Put the current directory back after reading the attachment.
+                        ChDir(currdir)
+                    End Try
                 End If
 
 
@@ -619,6 +631,7 @@ Partial Public Class Form1
 
                     End Using
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
 
                 End Try
 
@@ -666,7 +679,7 @@ Partial Public Class Form1
         paysaldoproposalrow("BEDRBOEK") = -8.6 'btw
         paysaldoproposalrow("REK") = 83090
         paysaldoproposalrow("TEGREK") = 28990
-        paysaldoproposalrow("BEDRBTW") = "-1,81" 'het te boeken bedraf
+        paysaldoproposalrow("BEDRBTW") = -1.81 'het te boeken bedraf
         paysaldoproposalrow("BTW") = 12
         paysaldoproposalrow("DAT") = "29-11-2011" 'de as datum, tabel datum
         ' Invoice 0 on this row, while the first row keeps the default invoice number.

@@ -164,6 +164,7 @@ Partial Public Class Form1
 
                         End Using
                     Catch ex As Exception
+                        MsgBox(ex.ToString)
 
                     End Try
 
@@ -411,6 +412,7 @@ Partial Public Class Form1
 
                         End Using
                     Catch ex As Exception
+                        MsgBox(ex.ToString)
 
                     End Try
 
@@ -543,6 +545,7 @@ Partial Public Class Form1
 
                         End Using
                     Catch ex As Exception
+                        MsgBox(ex.ToString)
 
                     End Try
 

@@ -152,6 +152,7 @@ Partial Public Class Form1
                         End Try
                     End Using
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
                 End Try
         End Select
 
@@ -281,6 +282,7 @@ Partial Public Class Form1
                         End Try
                     End Using
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
                 End Try
 
 
@@ -409,6 +411,7 @@ Partial Public Class Form1
                         End Try
                     End Using
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
                 End Try
         End Select
     End Sub
@@ -570,6 +573,7 @@ Partial Public Class Form1
                         End Try
                     End Using
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
                     Return Nothing
                 End Try
             Case Else
@@ -701,6 +705,7 @@ Partial Public Class Form1
                         End Try
                     End Using
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
                 End Try
         End Select
     End Sub

@@ -30,8 +30,8 @@ Partial Public Class Form1
 
         Dim DATA_NAAR_VA As String
 
-        ' Joined with TAB into three field names: ART, STD, ZKSL.
-        SQLSELECTFIELDS = "ART" + TAB + "STD" + TAB + "ZKSL"
+        ' Joined with TAB into four field names: ART, STD, ZKSL and the AFBEELDING shown below.
+        SQLSELECTFIELDS = "ART" + TAB + "STD" + TAB + "ZKSL" + TAB + "AFBEELDING"
         ORDERBY = "ART"
 
         DATA_NAAR_VA = ""
@@ -519,6 +519,7 @@ Partial Public Class Form1
                         End Try
                     End Using
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
                 End Try
         End Select
 
@@ -626,7 +627,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         PictureBox1.Visible = False
-        Dim ds As DataSet = HaalArtikelData("ARTAFB", "ART" + TAB + "STD" + TAB + "ZKSL", "ART", "=", DataGridViewArt.CurrentRow.Cells("NR").Value.ToString, "ART")
+        Dim ds As DataSet = HaalArtikelData("ARTAFB", "ART" + TAB + "STD" + TAB + "ZKSL" + TAB + "AFBEELDING", "ART", "=", DataGridViewArt.CurrentRow.Cells("NR").Value.ToString, "ART")
         If ds Is Nothing Then Exit Sub
         Label29.Text = "Aantal afbeeldingen: " + ds.Tables("METADATA").Rows(0).Item("RECORDCOUNT")
         If ds.Tables("DATA").Rows.Count > 0 Then

@@ -198,7 +198,8 @@ Partial Public Class Form1
                     End Using
                 Catch ex As Exception
                     ' A failed upload, including an HTTP error status raised by WebClient, ends
-                    ' here with no message, and ds1 has no tables.
+                    ' here with its message, and ds1 has no tables.
+                    MsgBox(ex.ToString)
                     Exit Try
                 End Try
         End Select
@@ -329,7 +330,8 @@ Partial Public Class Form1
                         End Try
                     End Using
                 Catch ex As Exception
-                    ' As in Button19_Click, a failed upload ends here with no message.
+                    ' As in Button19_Click, a failed upload ends here with its message.
+                    MsgBox(ex.ToString)
                     Exit Try
                 End Try
 
@@ -436,6 +438,7 @@ Partial Public Class Form1
                         End Try
                     End Using
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
                     Exit Try
                 End Try
 

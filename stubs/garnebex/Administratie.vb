@@ -265,7 +265,6 @@ Public Class Administratie
             Dim Waarde = Function(naam As String) If(selectie.Columns.Contains(naam), Tekst(sel(naam)), "")
             Dim velden As List(Of String) = Waarde("SELECTFIELDS").Split(TAB).Where(Function(v) v <> "").Select(Function(v) Veld(bron, v)).ToList()
             If velden.Count = 0 Then velden = bron.Columns.Cast(Of DataColumn)().Select(Function(k) k.ColumnName).ToList()
-            If bron.TableName = "ARTAFB" AndAlso Not velden.Contains("AFBEELDING") Then velden.Add("AFBEELDING")
 
             Dim rijen As IEnumerable(Of DataRow) = Selecteer(bron, sel)
             For Each sorteerveld As String In Waarde("ORDERBY").Split(TAB).Where(Function(v) v <> "").Reverse()
