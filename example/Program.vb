@@ -1,4 +1,4 @@
-' Example: the three client libraries (002 ws1_json, 003 ws_dorrivex, 004 ws1_xml) against the
+' Example: the three client libraries (ws1_json, ws_dorrivex, ws1_xml) against the
 ' garnebex services; App.config points them at the stand-in on this machine.
 Module Program
 

@@ -37,7 +37,7 @@ Friend Module Ui
 
     ''' <summary>Shows a new Form1 as the program does, started from its output folder, with the given method chosen.</summary>
     Friend Function NieuwForm(ByVal methode As String) As Form1
-        Environment.CurrentDirectory = Path.Combine(StandIn.Wortel, "001_ixrivex", "src", "bin", "Debug")
+        Environment.CurrentDirectory = Path.Combine(StandIn.Wortel, "src", "ixrivex", "bin", "Debug")
         Dim form As New Form1()
         form.Show()
         form.combometh.SelectedItem = methode

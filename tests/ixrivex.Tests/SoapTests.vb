@@ -88,7 +88,7 @@ Public Class SoapTests
             Dim boekingen As DataTable = Records("BOE")
             Assert.Equal(101, boekingen.Rows.Count)
             Assert.Equal(1000.0, CDbl(boekingen.Rows(0)("BEDRBOEK")))
-            Dim bijlage As String = Convert.ToBase64String(File.ReadAllBytes(Path.Combine(Wortel, "001_ixrivex", "src", "voorbeeldbijlage.pdf")))
+            Dim bijlage As String = Convert.ToBase64String(File.ReadAllBytes(Path.Combine(Wortel, "src", "ixrivex", "voorbeeldbijlage.pdf")))
             Assert.Equal(Enumerable.Repeat(bijlage, 101), Records("DIGDOS").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("FILE"))))
         End Using
     End Sub
