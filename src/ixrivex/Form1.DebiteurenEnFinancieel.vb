@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This is the separator between entries of a multi-entry selection field.
     ''' </summary>
-    Dim TAB As String = Microsoft.VisualBasic.ChrW(9)
+    Dim TAB As String = vbTab
     Private partnerkey As String = "abcdefghijklmnopqrstuvwxyz"
     Private omgevingscode_demoadministratie As String = "00000"
 
@@ -45,8 +45,7 @@ Partial Public Class Form1
         Select Case combometh.SelectedItem
             Case "SOAP"
                 Dim wsSvc As New GarneBex.GarneBexService
-                Dim errFuncms As String = ""
-                Dim ResultDataset As New DataSet
+                Dim errormsg As String = ""
                 Dim ParSoapDataset As New DataSet
                 Dim ParTable As DataTable
                 ParTable = ParSoapDataset.Tables.Add()
@@ -61,8 +60,8 @@ Partial Public Class Form1
                 ParTable.Columns.Add("WHEREVALUES", GetType(String)).DefaultValue = txtDebNr.Text
                 Dim ParRow As DataRow = ParTable.NewRow()
                 ParTable.Rows.Add(ParRow)
-                If wsSvc.DeleteStamtabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, ParSoapDataset, errFuncms) = False Then
-                    MsgBox("Debiteur verwijderen mislukt: " + errFuncms)
+                If wsSvc.DeleteStamtabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, ParSoapDataset, errormsg) = False Then
+                    MsgBox("Debiteur verwijderen mislukt: " + errormsg)
                     Exit Select
                 Else
                     MsgBox("Debiteur verwijderen gelukt.")
@@ -77,8 +76,7 @@ Partial Public Class Form1
                     Exit Sub
                 End If
                 Dim wsSvc As New ws1_xml.ws1_xml
-                Dim errFuncms As String = ""
-                Dim ResultDataset As New DataSet
+                Dim errormsg As String = ""
                 Dim ParXmlDataset As New DataSet
                 Dim ParTable As DataTable
                 ParTable = ParXmlDataset.Tables.Add()
@@ -95,24 +93,24 @@ Partial Public Class Form1
                 ' them changes the instruction.
                 ParXmlDataset.WriteXml(xmlinstructie)
                 Dim xmlstr As String = xmlinstructie.ToString
-                If wsSvc.DeleteStamtabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, xmlstr, errFuncms) = False Then
-                    MsgBox("Debiteur verwijderen mislukt: " + errFuncms)
+                If wsSvc.DeleteStamtabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, xmlstr, errormsg) = False Then
+                    MsgBox("Debiteur verwijderen mislukt: " + errormsg)
                     Exit Select
                 Else
                     MsgBox("Debiteur verwijderen gelukt.")
                 End If
             Case "API"
-                Dim ParDataslummen As New NameValueCollection
-                ParDataslummen.Add("partnerkey", txtPartnerKey.Text)
-                ParDataslummen.Add("omgevingscode", txtOmgevingsCode.Text)
+                Dim data As New NameValueCollection
+                data.Add("partnerkey", txtPartnerKey.Text)
+                data.Add("omgevingscode", txtOmgevingsCode.Text)
                 ' ACTIE selects the operation on the post interface. The field carrying the
                 ' instruction is named to match it: MUTATIE for delete, STAMTABEL for create,
                 ' SELECTIE for selection.
-                ParDataslummen.Add("ACTIE", "DELETESTAMTABELRECORD")
-                ParDataslummen.Add("SESSIONID", txtSessionId.Text)
-                Dim ParSoapDataset As New DataSet
+                data.Add("ACTIE", "DELETESTAMTABELRECORD")
+                data.Add("SESSIONID", txtSessionId.Text)
+                Dim ParXmlDataset As New DataSet
                 Dim ParTable As DataTable
-                ParTable = ParSoapDataset.Tables.Add()
+                ParTable = ParXmlDataset.Tables.Add()
                 ParTable.TableName = "SELECTION"
                 ParTable.Columns.Add("TABLE", GetType(String)).DefaultValue = "DEB"
                 ParTable.Columns.Add("WHEREFIELDS", GetType(String)).DefaultValue = "NR"
@@ -121,14 +119,14 @@ Partial Public Class Form1
                 Dim ParRow As DataRow = ParTable.NewRow()
                 ParTable.Rows.Add(ParRow)
                 Dim sw As New System.IO.StringWriter
-                ParSoapDataset.WriteXml(sw)
-                Dim CreateStamtabelInstructie As String = sw.ToString()
-                ParDataslummen.Add("MUTATIE", CreateStamtabelInstructie)
+                ParXmlDataset.WriteXml(sw)
+                Dim DeleteStamtabelInstructie As String = sw.ToString()
+                data.Add("MUTATIE", DeleteStamtabelInstructie)
                 Try
                     Using wc As New System.Net.WebClient
                         ' UploadValues sends the collection as form fields in the request body.
                         ' The whole instruction travels as a single field holding the XML text.
-                        Dim result As Byte() = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", ParDataslummen)
+                        Dim result As Byte() = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
                         ' The response is always decoded as UTF-8, whatever encoding the server
                         ' declares.
                         Dim responsebody As String = System.Text.Encoding.UTF8.GetString(result)
@@ -172,8 +170,7 @@ Partial Public Class Form1
         Select Case combometh.SelectedItem
             Case "SOAP"
                 Dim wsSvc As New GarneBex.GarneBexService
-                Dim errFuncms As String = ""
-                Dim ResultDataset As New DataSet
+                Dim errormsg As String = ""
                 Dim ParSoapDataset As New DataSet
                 Dim ParTable As DataTable
                 ParTable = ParSoapDataset.Tables.Add()
@@ -189,11 +186,10 @@ Partial Public Class Form1
                 ParTable.Columns.Add("ZKSL", GetType(String)).DefaultValue = txtZKSLNieuw.Text
                 ParRow = ParTable.NewRow()
                 ParTable.Rows.Add(ParRow)
-                Dim Parameters As String() = Nothing
                 ' The success message and txtDebNr both use txtNrNieuw as it stands after this
                 ' call.
-                If wsSvc.CreateStamTabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, ParSoapDataset, txtNrNieuw.Text, errFuncms) = False Then
-                    MsgBox("debiteur aangemaakt mislukt: " + errFuncms)
+                If wsSvc.CreateStamTabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, ParSoapDataset, txtNrNieuw.Text, errormsg) = False Then
+                    MsgBox("debiteur aangemaakt mislukt: " + errormsg)
                     Exit Select
                 Else
                     MsgBox("debiteur aangemaakt, deb.nr: " + txtNrNieuw.Text)
@@ -207,8 +203,7 @@ Partial Public Class Form1
                     Exit Sub
                 End If
                 Dim wsSvc As New ws1_xml.ws1_xml
-                Dim errFuncms As String = ""
-                Dim ResultDataset As New DataSet
+                Dim errormsg As String = ""
                 Dim xmlDataset As New DataSet
                 Dim ParTable As DataTable
                 ParTable = xmlDataset.Tables.Add()
@@ -225,20 +220,19 @@ Partial Public Class Form1
                 xmlDataset.WriteXml(xmlinstructie)
                 Dim xmlstr As String = xmlinstructie.ToString
 
-                Dim Parameters As String() = Nothing
-                If wsSvc.CreateStamTabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, xmlstr, txtNrNieuw.Text, errFuncms) = False Then
-                    MsgBox("debiteur aangemaakt mislukt: " + errFuncms)
+                If wsSvc.CreateStamTabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, xmlstr, txtNrNieuw.Text, errormsg) = False Then
+                    MsgBox("debiteur aangemaakt mislukt: " + errormsg)
                     Exit Select
                 Else
                     MsgBox("debiteur aangemaakt, deb.nr: " + txtNrNieuw.Text)
                     txtDebNr.Text = txtNrNieuw.Text
                 End If
             Case "API"
-                Dim ParDataslummen As New NameValueCollection
-                ParDataslummen.Add("partnerkey", txtPartnerKey.Text)
-                ParDataslummen.Add("omgevingscode", txtOmgevingsCode.Text)
-                ParDataslummen.Add("ACTIE", "CREATESTAMTABELRECORD")
-                ParDataslummen.Add("SESSIONID", txtSessionId.Text)
+                Dim data As New NameValueCollection
+                data.Add("partnerkey", txtPartnerKey.Text)
+                data.Add("omgevingscode", txtOmgevingsCode.Text)
+                data.Add("ACTIE", "CREATESTAMTABELRECORD")
+                data.Add("SESSIONID", txtSessionId.Text)
                 Dim xmlDataset As New DataSet
                 Dim ParTable As DataTable
                 ParTable = xmlDataset.Tables.Add()
@@ -256,10 +250,10 @@ Partial Public Class Form1
                 Dim CreateStamtabelInstructie As String = sw.ToString()
                 ' The create instruction goes under STAMTABEL, not MUTATIE, matching ACTIE
                 ' CREATESTAMTABELRECORD.
-                ParDataslummen.Add("STAMTABEL", CreateStamtabelInstructie)
+                data.Add("STAMTABEL", CreateStamtabelInstructie)
                 Try
                     Using wc As New System.Net.WebClient
-                        Dim result As Byte() = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", ParDataslummen)
+                        Dim result As Byte() = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
                         Dim responsebody As String = System.Text.Encoding.UTF8.GetString(result)
                         Dim ResultDataset As New DataSet
                         Try
@@ -298,7 +292,7 @@ Partial Public Class Form1
         Select Case combometh.SelectedItem
             Case "SOAP"
                 Dim wsSvc As New GarneBex.GarneBexService
-                Dim errFuncms As String = ""
+                Dim errormsg As String = ""
                 Dim ResultDataset As New DataSet
                 Dim ParSoapDataset As New DataSet
                 Dim ParTable As DataTable
@@ -323,8 +317,8 @@ Partial Public Class Form1
                 ParTable.Columns.Add("SELECTPAGE", GetType(Integer)).DefaultValue = 1
                 Dim ParRow As DataRow = ParTable.NewRow()
                 ParTable.Rows.Add(ParRow)
-                If wsSvc.GetStamtabelRecords(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, ParSoapDataset, ResultDataset, errFuncms) = False Then
-                    MsgBox("GetStamtabelRecords mislukt: " + errFuncms)
+                If wsSvc.GetStamtabelRecords(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, ParSoapDataset, ResultDataset, errormsg) = False Then
+                    MsgBox("GetStamtabelRecords mislukt: " + errormsg)
                     Exit Select
                 End If
                 DataGridView4.Columns.Clear()
@@ -333,7 +327,7 @@ Partial Public Class Form1
                 DataGridView4.DataSource = ResultDataset.Tables("DATA")
             Case "XML"
                 Dim wsSvc As New ws1_xml.ws1_xml
-                Dim errFuncms As String = ""
+                Dim errormsg As String = ""
                 Dim ResultXml As String = ""
                 Dim ParXmlDataset As New DataSet
                 Dim ParTable As DataTable
@@ -351,8 +345,8 @@ Partial Public Class Form1
                 ParTable.Rows.Add(ParRow)
                 Dim xmlinstructie As New System.IO.StringWriter
                 ParXmlDataset.WriteXml(xmlinstructie)
-                If wsSvc.GetStamtabelRecords(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, xmlinstructie.ToString, ResultXml, errFuncms) = False Then
-                    MsgBox("GetStamtabelRecords mislukt: " + errFuncms)
+                If wsSvc.GetStamtabelRecords(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, xmlinstructie.ToString, ResultXml, errormsg) = False Then
+                    MsgBox("GetStamtabelRecords mislukt: " + errormsg)
                     Exit Select
                 End If
                 Dim ResultDataset As New DataSet
@@ -360,11 +354,11 @@ Partial Public Class Form1
                 DataGridView4.Columns.Clear()
                 DataGridView4.DataSource = ResultDataset.Tables("DATA")
             Case "API"
-                Dim ParDataslummen As New NameValueCollection
-                ParDataslummen.Add("partnerkey", txtPartnerKey.Text)
-                ParDataslummen.Add("omgevingscode", txtOmgevingsCode.Text)
-                ParDataslummen.Add("ACTIE", "GETSTAMTABELRECORDS")
-                ParDataslummen.Add("SESSIONID", txtSessionId.Text)
+                Dim data As New NameValueCollection
+                data.Add("partnerkey", txtPartnerKey.Text)
+                data.Add("omgevingscode", txtOmgevingsCode.Text)
+                data.Add("ACTIE", "GETSTAMTABELRECORDS")
+                data.Add("SESSIONID", txtSessionId.Text)
                 Dim ParTable As DataTable
                 ' The table is built on its own and only a copy is put in SelectieDataset. Being
                 ' unnamed, it also gets the default table name when added.
@@ -382,15 +376,15 @@ Partial Public Class Form1
                 ParTable.Rows.Add(ParRow)
                 Dim SelectieDataset As New DataSet
                 SelectieDataset.Tables.Add(ParTable.Copy)
-                Dim xmlSelectieDataslummen As New System.IO.StringWriter
-                SelectieDataset.WriteXml(xmlSelectieDataslummen)
-                Dim xmlSelectie As String = xmlSelectieDataslummen.ToString()
+                Dim writer As New System.IO.StringWriter
+                SelectieDataset.WriteXml(writer)
+                Dim xmlSelectie As String = writer.ToString()
                 ' A selection request carries its instruction under SELECTIE, matching ACTIE
                 ' GETSTAMTABELRECORDS.
-                ParDataslummen.Add("SELECTIE", xmlSelectie)
+                data.Add("SELECTIE", xmlSelectie)
                 Try
                     Using wc As New System.Net.WebClient
-                        Dim result As Byte() = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", ParDataslummen)
+                        Dim result As Byte() = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
                         Dim responsebody As String = System.Text.Encoding.UTF8.GetString(result)
                         Dim ResultDataset As New DataSet
                         Try
@@ -399,12 +393,10 @@ Partial Public Class Form1
                                 MsgBox("Keepsession mislukt: " + ResultDataset.Tables("ERROR").Rows(0).Item("MESSAGE"))
                                 Exit Sub
                             End If
-                            Dim resultDS As New DataSet
-                            resultDS.ReadXml(New XmlTextReader(New StringReader(responsebody)) With {.DtdProcessing = DtdProcessing.Prohibit})
                             DataGridView4.Columns.Clear()
                             ' Only the DATA table of the response is shown. The Columns.Clear
                             ' above drops the columns left from an earlier binding.
-                            DataGridView4.DataSource = resultDS.Tables("DATA")
+                            DataGridView4.DataSource = ResultDataset.Tables("DATA")
                         Catch ex As Exception
                             MsgBox("return waarde is geen geldige XML: " + ex.ToString)
                             Exit Sub
@@ -439,7 +431,7 @@ Partial Public Class Form1
         End If
 
         Dim wsSvc As New GarneBex.GarneBexService
-        Dim errFuncms As String = ""
+        Dim errormsg As String = ""
         Dim ResultDataset As New DataSet
         Dim ParSoapDataset As New DataSet
         Dim ParTable As DataTable
@@ -458,8 +450,8 @@ Partial Public Class Form1
         ParTable.Columns.Add("SELECTPAGE", GetType(Integer)).DefaultValue = 1
         Dim ParRow As DataRow = ParTable.NewRow()
         ParTable.Rows.Add(ParRow)
-        If wsSvc.GetStamtabelRecords(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, ParSoapDataset, ResultDataset, errFuncms) = False Then
-            MsgBox("GetStamtabelRecords mislukt: " + errFuncms)
+        If wsSvc.GetStamtabelRecords(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, ParSoapDataset, ResultDataset, errormsg) = False Then
+            MsgBox("GetStamtabelRecords mislukt: " + errormsg)
             Exit Sub
         End If
         DataGridView6.Columns.Clear()
@@ -492,10 +484,10 @@ Partial Public Class Form1
         Dim pnRow As DataRow = ParTable.NewRow
         ParTable.Rows.Add(pnRow)
         Dim ResultPeriodeSaldoDataset As New DataSet
-        Dim errFuncms As String = ""
+        Dim errormsg As String = ""
         Dim wsSvc As New GarneBex.GarneBexService
-        If wsSvc.GetAdmInfo(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, GetAdmInfoPeriodeSaldo, ResultPeriodeSaldoDataset, errFuncms) = False Then
-            MsgBox("GetAdmInfo mislukt: " + errFuncms)
+        If wsSvc.GetAdmInfo(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, GetAdmInfoPeriodeSaldo, ResultPeriodeSaldoDataset, errormsg) = False Then
+            MsgBox("GetAdmInfo mislukt: " + errormsg)
             Exit Sub
         End If
         datagrid_proefsaldi.Columns.Clear()
@@ -552,15 +544,15 @@ Partial Public Class Form1
                 End If
                 ds.ReadXml(New XmlTextReader(New StringReader(xmlretval)) With {.XmlResolver = Nothing})
             Case "API"
-                Dim ParDataslummen As New NameValueCollection
-                ParDataslummen.Add("partnerkey", txtPartnerKey.Text)
-                ParDataslummen.Add("omgevingscode", txtOmgevingsCode.Text)
-                ParDataslummen.Add("ACTIE", "GETSTAMTABELRECORDS")
-                ParDataslummen.Add("SESSIONID", txtSessionId.Text)
-                ParDataslummen.Add("SELECTIE", sw.ToString())
+                Dim data As New NameValueCollection
+                data.Add("partnerkey", txtPartnerKey.Text)
+                data.Add("omgevingscode", txtOmgevingsCode.Text)
+                data.Add("ACTIE", "GETSTAMTABELRECORDS")
+                data.Add("SESSIONID", txtSessionId.Text)
+                data.Add("SELECTIE", sw.ToString())
                 Try
                     Using wc As New System.Net.WebClient
-                        Dim responsebody As String = System.Text.Encoding.UTF8.GetString(wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", ParDataslummen))
+                        Dim responsebody As String = System.Text.Encoding.UTF8.GetString(wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", data))
                         Try
                             ds.ReadXml(New XmlTextReader(New StringReader(responsebody)) With {.XmlResolver = Nothing})
                             If ds.Tables.Contains("ERROR") Then
@@ -618,10 +610,10 @@ Partial Public Class Form1
         ParTable.Columns.Add("TABLE", GetType(String)).DefaultValue = tabel
         ParTable.Rows.Add(ParTable.NewRow)
         Dim ResultDataset As New DataSet
-        Dim errFuncms As String = ""
+        Dim errormsg As String = ""
         Dim wsSvc As New GarneBex.GarneBexService
-        If wsSvc.GetAdmInfo(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, GetAdmInfoSelectie, ResultDataset, errFuncms) = False Then
-            MsgBox("GetAdmInfo mislukt: " + errFuncms)
+        If wsSvc.GetAdmInfo(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, GetAdmInfoSelectie, ResultDataset, errormsg) = False Then
+            MsgBox("GetAdmInfo mislukt: " + errormsg)
             Return Nothing
         End If
         Return ResultDataset
@@ -665,32 +657,32 @@ Partial Public Class Form1
         Dim verkooporderxml As String = sw.ToString
 
         Dim ordnr As Integer = 0
-        Dim errFuncms As String = ""
+        Dim errormsg As String = ""
         Select Case combometh.SelectedItem
             Case "SOAP"
                 Dim wsSvc As New GarneBex.GarneBexService
-                If wsSvc.CreateVerkoopOrder(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, Verkooporder, ordnr, errFuncms) = False Then
-                    MsgBox("Verkooporder aanmaken mislukt: " + errFuncms)
+                If wsSvc.CreateVerkoopOrder(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, Verkooporder, ordnr, errormsg) = False Then
+                    MsgBox("Verkooporder aanmaken mislukt: " + errormsg)
                     Exit Sub
                 End If
                 txtOrdNr.Text = ordnr.ToString
             Case "XML"
                 Dim wsSvc As New ws1_xml.ws1_xml
-                If wsSvc.CreateVerkoopOrder(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, verkooporderxml, ordnr, errFuncms) = False Then
-                    MsgBox("Verkooporder aanmaken mislukt: " + errFuncms)
+                If wsSvc.CreateVerkoopOrder(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, verkooporderxml, ordnr, errormsg) = False Then
+                    MsgBox("Verkooporder aanmaken mislukt: " + errormsg)
                     Exit Sub
                 End If
                 txtOrdNr.Text = ordnr.ToString
             Case "API"
-                Dim ParDataslummen As New NameValueCollection
-                ParDataslummen.Add("partnerkey", txtPartnerKey.Text)
-                ParDataslummen.Add("omgevingscode", txtOmgevingsCode.Text)
-                ParDataslummen.Add("ACTIE", "CREATEVERKOOPORDER")
-                ParDataslummen.Add("SESSIONID", txtSessionId.Text)
-                ParDataslummen.Add("VERKOOPORDER", verkooporderxml)
+                Dim data As New NameValueCollection
+                data.Add("partnerkey", txtPartnerKey.Text)
+                data.Add("omgevingscode", txtOmgevingsCode.Text)
+                data.Add("ACTIE", "CREATEVERKOOPORDER")
+                data.Add("SESSIONID", txtSessionId.Text)
+                data.Add("VERKOOPORDER", verkooporderxml)
                 Try
                     Using wc As New System.Net.WebClient
-                        Dim responsebody As String = System.Text.Encoding.UTF8.GetString(wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", ParDataslummen))
+                        Dim responsebody As String = System.Text.Encoding.UTF8.GetString(wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", data))
                         Dim ResultDataset As New DataSet
                         Try
                             ResultDataset.ReadXml(New XmlTextReader(New StringReader(responsebody)) With {.XmlResolver = Nothing})
