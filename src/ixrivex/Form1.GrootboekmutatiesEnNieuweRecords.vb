@@ -11,26 +11,26 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         DataGridViewArt.Columns.Clear()
-        Dim top As Integer
-        Dim ordl As String
-        Dim tex As String
-        Dim debs As String
-        Dim tabelstring As String
-        Dim betekvelden As String
+        Dim maxresult As Integer
+        Dim whereoperators As String
+        Dim orderby As String
+        Dim wherevalues As String
+        Dim selectfields As String
+        Dim wherefields As String
         Dim tabel As String = "GRBMUT"
-        Dim dsreturnvar As DataSet
+        Dim selectie As DataSet
         Dim ds1 As DataSet
-        Dim drip As DataRow
+        Dim dr As DataRow
 
         ' Six field names in one string, separated by TAB, in the order written here.
-        tabelstring = "JR" & TAB & "PN" & TAB & "DAGB" & TAB & "RG" & TAB & "BEDR" & TAB & "BOE_OMSCHR"
-        top = 0
-        tex = "PN"
+        selectfields = "JR" & TAB & "PN" & TAB & "DAGB" & TAB & "RG" & TAB & "BEDR" & TAB & "BOE_OMSCHR"
+        maxresult = 0
+        orderby = "PN"
         ' These values go into the selection row of all three variants, so a change here alters
         ' the SOAP, XML and API requests alike.
-        debs = ""
-        ordl = ""
-        betekvelden = ""
+        wherevalues = ""
+        whereoperators = ""
+        wherefields = ""
         ds1 = New DataSet()
         ' A value other than SOAP, XML or API matches no case. ds1 then has no tables and the
         ' count block after Select Case is skipped.
@@ -45,24 +45,24 @@ Partial Public Class Form1
                 Dim ws1retval As String = ""
                 Dim dt As DataTable
 
-                dsreturnvar = New DataSet
+                selectie = New DataSet
                 ' Tables.Add() with no name gives the table the default name Table1. The XML and
                 ' API variants get the same name when their unnamed table is added to a DataSet.
-                dt = dsreturnvar.Tables.Add
+                dt = selectie.Tables.Add
                 dt.Columns.Add("TABLE", GetType(String)).DefaultValue = tabel
-                dt.Columns.Add("SELECTFIELDS", GetType(String)).DefaultValue = tabelstring
-                dt.Columns.Add("WHEREFIELDS", GetType(String)).DefaultValue = betekvelden
-                dt.Columns.Add("WHEREOPERATORS", GetType(String)).DefaultValue = ordl
-                dt.Columns.Add("WHEREVALUES", GetType(String)).DefaultValue = debs
-                dt.Columns.Add("ORDERBY", GetType(String)).DefaultValue = tex
-                dt.Columns.Add("MAXRESULT", GetType(Integer)).DefaultValue = top
+                dt.Columns.Add("SELECTFIELDS", GetType(String)).DefaultValue = selectfields
+                dt.Columns.Add("WHEREFIELDS", GetType(String)).DefaultValue = wherefields
+                dt.Columns.Add("WHEREOPERATORS", GetType(String)).DefaultValue = whereoperators
+                dt.Columns.Add("WHEREVALUES", GetType(String)).DefaultValue = wherevalues
+                dt.Columns.Add("ORDERBY", GetType(String)).DefaultValue = orderby
+                dt.Columns.Add("MAXRESULT", GetType(Integer)).DefaultValue = maxresult
                 dt.Columns.Add("PAGESIZE", GetType(Integer)).DefaultValue = 0
                 dt.Columns.Add("SELECTPAGE", GetType(Integer)).DefaultValue = 0
                 ' NewRow fills each field from its column's DefaultValue, so this single row
                 ' carries the whole selection.
-                drip = dt.NewRow
-                dt.Rows.Add(drip)
-                If Not ws1.GetStamtabelRecords(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, dsreturnvar, ds1, ws1retval) Then
+                dr = dt.NewRow
+                dt.Rows.Add(dr)
+                If Not ws1.GetStamtabelRecords(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, selectie, ds1, ws1retval) Then
                     MsgBox("GetStamtabelRecords mislukt: " & ws1retval)
                 Else
                     ' Dropping the old columns before rebinding keeps columns from a previous
@@ -87,12 +87,12 @@ Partial Public Class Form1
 
                 dt = New DataTable
                 dt.Columns.Add("TABLE", GetType(String)).DefaultValue = tabel
-                dt.Columns.Add("SELECTFIELDS", GetType(String)).DefaultValue = tabelstring
-                dt.Columns.Add("WHEREFIELDS", GetType(String)).DefaultValue = betekvelden
-                dt.Columns.Add("WHEREOPERATORS", GetType(String)).DefaultValue = ordl
-                dt.Columns.Add("WHEREVALUES", GetType(String)).DefaultValue = debs
-                dt.Columns.Add("ORDERBY", GetType(String)).DefaultValue = tex
-                dt.Columns.Add("MAXRESULT", GetType(Integer)).DefaultValue = top
+                dt.Columns.Add("SELECTFIELDS", GetType(String)).DefaultValue = selectfields
+                dt.Columns.Add("WHEREFIELDS", GetType(String)).DefaultValue = wherefields
+                dt.Columns.Add("WHEREOPERATORS", GetType(String)).DefaultValue = whereoperators
+                dt.Columns.Add("WHEREVALUES", GetType(String)).DefaultValue = wherevalues
+                dt.Columns.Add("ORDERBY", GetType(String)).DefaultValue = orderby
+                dt.Columns.Add("MAXRESULT", GetType(Integer)).DefaultValue = maxresult
                 dt.Columns.Add("PAGESIZE", GetType(Integer)).DefaultValue = 0
                 dt.Columns.Add("SELECTPAGE", GetType(Integer)).DefaultValue = 0
                 Dim drx As DataRow = dt.NewRow
@@ -120,22 +120,22 @@ Partial Public Class Form1
 
 
             Case "API"
-                Dim Voorbeeldinginvullingen As New System.Collections.Specialized.NameValueCollection
-                Voorbeeldinginvullingen.Add("partnerkey", txtPartnerKey.Text)
-                Voorbeeldinginvullingen.Add("omgevingscode", txtOmgevingsCode.Text)
-                Voorbeeldinginvullingen.Add("ACTIE", "GETSTAMTABELRECORDS")
-                Voorbeeldinginvullingen.Add("SESSIONID", txtSessionId.Text)
+                Dim data As New System.Collections.Specialized.NameValueCollection
+                data.Add("partnerkey", txtPartnerKey.Text)
+                data.Add("omgevingscode", txtOmgevingsCode.Text)
+                data.Add("ACTIE", "GETSTAMTABELRECORDS")
+                data.Add("SESSIONID", txtSessionId.Text)
 
                 Dim dt As DataTable
 
                 dt = New DataTable
                 dt.Columns.Add("TABLE", GetType(String)).DefaultValue = tabel
-                dt.Columns.Add("SELECTFIELDS", GetType(String)).DefaultValue = tabelstring
-                dt.Columns.Add("WHEREFIELDS", GetType(String)).DefaultValue = betekvelden
-                dt.Columns.Add("WHEREOPERATORS", GetType(String)).DefaultValue = ordl
-                dt.Columns.Add("WHEREVALUES", GetType(String)).DefaultValue = debs
-                dt.Columns.Add("ORDERBY", GetType(String)).DefaultValue = tex
-                dt.Columns.Add("MAXRESULT", GetType(Integer)).DefaultValue = top
+                dt.Columns.Add("SELECTFIELDS", GetType(String)).DefaultValue = selectfields
+                dt.Columns.Add("WHEREFIELDS", GetType(String)).DefaultValue = wherefields
+                dt.Columns.Add("WHEREOPERATORS", GetType(String)).DefaultValue = whereoperators
+                dt.Columns.Add("WHEREVALUES", GetType(String)).DefaultValue = wherevalues
+                dt.Columns.Add("ORDERBY", GetType(String)).DefaultValue = orderby
+                dt.Columns.Add("MAXRESULT", GetType(Integer)).DefaultValue = maxresult
                 ' Only the API variant asks for paging, 500 records on page 1. SOAP and XML send 0
                 ' for both.
                 dt.Columns.Add("PAGESIZE", GetType(Integer)).DefaultValue = 500
@@ -147,14 +147,14 @@ Partial Public Class Form1
                 Dim swapix As New StringWriter()
                 dsapix.WriteXml(swapix)
                 Dim retstrapix As String = swapix.ToString()
-                Voorbeeldinginvullingen.Add("SELECTIE", retstrapix)
+                data.Add("SELECTIE", retstrapix)
                 Try
                     Using x As New System.Net.WebClient
                         Dim byteArray As Byte()
 
                         ' UploadValues posts the collection as a form-encoded body. SELECTIE
                         ' carries the whole XML selection as one field value.
-                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", Voorbeeldinginvullingen)
+                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
                         Dim response As String
 
                         ' The reply bytes are decoded as UTF-8 whatever charset the server
@@ -260,9 +260,7 @@ Partial Public Class Form1
 
                 Dim ws1 As New GarneBex.GarneBexService
                 Dim ws1retval As String = ""
-                Dim debsretval As New DataSet
 
-                Dim returnfields() As String = Nothing
                 ' The message and txtDebNr both use txtNrNieuw.Text as it stands after the call.
                 If Not ws1.CreateStamTabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, ds_Art, txtNrNieuw.Text, ws1retval) Then
                     MsgBox("Artikel aangemaakt mislukt: " & ws1retval)
@@ -279,13 +277,11 @@ Partial Public Class Form1
                 End If
                 Dim ws1 As New ws1_xml.ws1_xml
                 Dim xmlretval As String = ""
-                Dim debsretval As New DataSet
                 Dim sw As New StringWriter()
                 ' METADATA was added first, so the XML reads
                 ' <NewDataSet><METADATA><TABLE>ART</TABLE></METADATA><DATA><NR>123456</NR>...</DATA></NewDataSet>.
                 ds_Art.WriteXml(sw)
                 Dim stamtabel As String = sw.ToString()
-                Dim returnfields() As String = Nothing
                 If Not ws1.CreateStamTabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, stamtabel, txtNrNieuw.Text, xmlretval) Then
                     MsgBox("Artikel aangemaakt mislukt: " & xmlretval)
                 Else
@@ -293,21 +289,21 @@ Partial Public Class Form1
                     txtDebNr.Text = txtNrNieuw.Text
                 End If
             Case "API"
-                Dim Voorbeeldinginvullingen As New System.Collections.Specialized.NameValueCollection
-                Voorbeeldinginvullingen.Add("partnerkey", txtPartnerKey.Text)
-                Voorbeeldinginvullingen.Add("omgevingscode", txtOmgevingsCode.Text)
-                Voorbeeldinginvullingen.Add("ACTIE", "CREATESTAMTABELRECORD")
-                Voorbeeldinginvullingen.Add("SESSIONID", txtSessionId.Text)
+                Dim data As New System.Collections.Specialized.NameValueCollection
+                data.Add("partnerkey", txtPartnerKey.Text)
+                data.Add("omgevingscode", txtOmgevingsCode.Text)
+                data.Add("ACTIE", "CREATESTAMTABELRECORD")
+                data.Add("SESSIONID", txtSessionId.Text)
                 Dim sw As New StringWriter()
                 ds_Art.WriteXml(sw)
                 Dim stamtabel As String = sw.ToString()
-                Voorbeeldinginvullingen.Add("STAMTABEL", stamtabel)
+                data.Add("STAMTABEL", stamtabel)
 
                 Try
                     Using x As New System.Net.WebClient
                         Dim byteArray As Byte()
 
-                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", Voorbeeldinginvullingen)
+                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
                         Dim response As String
 
                         response = System.Text.Encoding.UTF8.GetString(byteArray)
@@ -372,9 +368,7 @@ Partial Public Class Form1
 
                 Dim ws1 As New GarneBex.GarneBexService
                 Dim ws1retval As String = ""
-                Dim debsretval As New DataSet
 
-                Dim returnfields() As String = Nothing
                 If Not ws1.CreateStamTabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, ds, txtNrNieuw.Text, ws1retval) Then
                     MsgBox("Artikel aangemaakt mislukt: " & ws1retval)
                 Else
@@ -390,11 +384,9 @@ Partial Public Class Form1
                 End If
                 Dim ws1 As New ws1_xml.ws1_xml
                 Dim xmlretval As String = ""
-                Dim debsretval As New DataSet
                 Dim sw As New StringWriter()
                 ds.WriteXml(sw)
                 Dim stamtabel As String = sw.ToString()
-                Dim returnfields() As String = Nothing
                 If Not ws1.CreateStamTabelRecord(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, stamtabel, txtNrNieuw.Text, xmlretval) Then
                     MsgBox("Artikel aangemaakt mislukt: " & xmlretval)
                 Else
@@ -402,20 +394,20 @@ Partial Public Class Form1
                     txtDebNr.Text = txtNrNieuw.Text
                 End If
             Case "API"
-                Dim Voorbeeldinginvullingen As New System.Collections.Specialized.NameValueCollection
-                Voorbeeldinginvullingen.Add("partnerkey", txtPartnerKey.Text)
-                Voorbeeldinginvullingen.Add("omgevingscode", txtOmgevingsCode.Text)
-                Voorbeeldinginvullingen.Add("ACTIE", "CREATESTAMTABELRECORD")
-                Voorbeeldinginvullingen.Add("SESSIONID", txtSessionId.Text)
+                Dim data As New System.Collections.Specialized.NameValueCollection
+                data.Add("partnerkey", txtPartnerKey.Text)
+                data.Add("omgevingscode", txtOmgevingsCode.Text)
+                data.Add("ACTIE", "CREATESTAMTABELRECORD")
+                data.Add("SESSIONID", txtSessionId.Text)
                 Dim sw As New StringWriter()
                 ds.WriteXml(sw)
                 Dim stamtabel As String = sw.ToString()
-                Voorbeeldinginvullingen.Add("STAMTABEL", stamtabel)
+                data.Add("STAMTABEL", stamtabel)
                 Try
                     Using x As New System.Net.WebClient
                         Dim byteArray As Byte()
 
-                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", Voorbeeldinginvullingen)
+                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
                         Dim response As String
 
                         response = System.Text.Encoding.UTF8.GetString(byteArray)
