@@ -38,7 +38,6 @@ Partial Public Class Form1
                     Dim errormsg As String = ""
 
                     ' de nieuw in te voeren gegevens
-                    Dim dset1 As DataSet = New DataSet
                     Dim journaalpost As DataSet = New DataSet
                     Dim table1 As DataTable = journaalpost.Tables.Add
                     ' The new row gets its values from the column DefaultValue, so the single row
@@ -48,8 +47,6 @@ Partial Public Class Form1
 
                     Dim row1 As DataRow = table1.NewRow
                     table1.Rows.Add(row1)
-
-                    Dim param1() As String = Nothing ' optioneel veldenarray
 
                     If Not garnebex_ws1.UpdateJournaalpost(Me.txtPartnerKey.Text, Me.txtOmgevingsCode.Text, Me.txtSessionId.Text, Me.txtPrimarykey.Text, journaalpost, errormsg) Then
                         MsgBox("Journaalpost aanpassen mislukt: " & errormsg)
@@ -83,11 +80,7 @@ Partial Public Class Form1
                     dset1.WriteXml(sw)
                     Dim journaalpostxml_ As String = sw.ToString
 
-                    ' Despite its name, this holds the primary key. It goes in the fourth
-                    ' argument, while the real session id goes third.
-                    Dim sessionid As String = Me.txtPrimarykey.Text
-
-                    If Not garnebex_xml_ws1_xml.UpdateJournaalpost(Me.txtPartnerKey.Text, Me.txtOmgevingsCode.Text, Me.txtSessionId.Text, sessionid, journaalpostxml_, errormsg) Then
+                    If Not garnebex_xml_ws1_xml.UpdateJournaalpost(Me.txtPartnerKey.Text, Me.txtOmgevingsCode.Text, Me.txtSessionId.Text, Me.txtPrimarykey.Text, journaalpostxml_, errormsg) Then
                         MsgBox("Journaalpost aanpassing mislukt: " & errormsg)
                     Else
                         MsgBox("Journaalpost aangepast.")
@@ -260,8 +253,6 @@ Partial Public Class Form1
                     Dim errormsg As String = ""
 
                     ' we maken een selectie op het debiteurenbestand
-                    Dim dset1 As DataSet = New DataSet
-
                     Dim dset_mutatie As DataSet = New DataSet
                     Dim table1 As DataTable = dset_mutatie.Tables.Add
                     ' The single SELECTION row reads as a where clause. For NR 1001 it is
@@ -309,8 +300,6 @@ Partial Public Class Form1
                     Dim errormsg As String = ""
 
                     ' we maken een selectie op het debiteurenbestand
-                    Dim dset1 As DataSet = New DataSet
-
                     Dim dset_mutatie As DataSet = New DataSet
                     Dim table1 As DataTable = dset_mutatie.Tables.Add
                     table1.TableName = "SELECTION"
@@ -491,11 +480,7 @@ Partial Public Class Form1
 
                     Dim garnebex_xml_ws1_xml As New ixrivex.ws1_xml.ws1_xml
 
-                    ' Despite its name, this holds the journal entry's primary key, not the
-                    ' session id.
-                    Dim sessionid As String = Me.txtPrimarykey.Text
-
-                    If Not garnebex_xml_ws1_xml.DeleteJournaalpost(Me.txtPartnerKey.Text, Me.txtOmgevingsCode.Text, Me.txtSessionId.Text, sessionid, errormsg) Then
+                    If Not garnebex_xml_ws1_xml.DeleteJournaalpost(Me.txtPartnerKey.Text, Me.txtOmgevingsCode.Text, Me.txtSessionId.Text, Me.txtPrimarykey.Text, errormsg) Then
                         MsgBox("Journaalpost verwijdering mislukt: " & errormsg)
                     Else
                         MsgBox("Journaalpost verwijderd.")
