@@ -231,16 +231,16 @@ Partial Public Class Form1
                         ' The reply bytes are decoded as UTF-8 before they are parsed as XML.
                         result = System.Text.Encoding.UTF8.GetString(byteResult)
 
-                        Dim ds_soap As New DataSet
+                        Dim ds_api As New DataSet
                         Try
                             ' The reply is parsed into a separate DataSet first. An error reply
                             ' then never puts tables into ds, so the image block after End Select
                             ' is skipped.
-                            ds_soap.ReadXml(New XmlTextReader(New StringReader(result)))
-                            If ds_soap.Tables.Contains("ERROR") Then
+                            ds_api.ReadXml(New XmlTextReader(New StringReader(result)))
+                            If ds_api.Tables.Contains("ERROR") Then
                                 ' Assumes the ERROR table has at least one row with a MESSAGE
                                 ' column.
-                                MsgBox("Keepsession mislukt: " + ds_soap.Tables("ERROR").Rows(0).Item("MESSAGE"))
+                                MsgBox("Keepsession mislukt: " + ds_api.Tables("ERROR").Rows(0).Item("MESSAGE"))
                             Else
                                 ds.ReadXml(New XmlTextReader(New StringReader(result)))
 
@@ -497,11 +497,11 @@ Partial Public Class Form1
                         byteResult = client.UploadValues(My.Settings.ixrivex_ws1_api, "post", nvc)
                         result = System.Text.Encoding.UTF8.GetString(byteResult)
 
-                        Dim ds_soap As New DataSet
+                        Dim ds_api As New DataSet
                         Try
-                            ds_soap.ReadXml(New XmlTextReader(New StringReader(result)))
-                            If ds_soap.Tables.Contains("ERROR") Then
-                                MsgBox("GetStamtabelrecords mislukt: " + ds_soap.Tables("ERROR").Rows(0).Item("MESSAGE"))
+                            ds_api.ReadXml(New XmlTextReader(New StringReader(result)))
+                            If ds_api.Tables.Contains("ERROR") Then
+                                MsgBox("GetStamtabelrecords mislukt: " + ds_api.Tables("ERROR").Rows(0).Item("MESSAGE"))
                             Else
                                 ds.ReadXml(New XmlTextReader(New StringReader(result)))
                                 DataGridViewArt.Columns.Clear()
