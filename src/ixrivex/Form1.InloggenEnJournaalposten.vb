@@ -315,58 +315,57 @@ Partial Public Class Form1
         End If
 
         'basisrubriek creeren
-        Dim Paysaldoproposal As New DataSet
+        Dim journaalpost As New DataSet
         ' The table name BOE and the column names are the field names the service reads. Every
         ' DefaultValue is copied into each new row.
-        Dim paysaldoproposaltable As DataTable = Paysaldoproposal.Tables.Add
-        paysaldoproposaltable.TableName = "BOE" 'BOE: basis boeking
-        paysaldoproposaltable.Columns.Add("JR", GetType(Integer)).DefaultValue = Now.Year '[jaar]
-        paysaldoproposaltable.Columns.Add("PN", GetType(Integer)).DefaultValue = Now.Month '[periode]
-        paysaldoproposaltable.Columns.Add("DAGB", GetType(Integer)).DefaultValue = 20 '[Dag]
-        paysaldoproposaltable.Columns.Add("REK", GetType(Integer)).DefaultValue = 20000 '[rekening]
-        paysaldoproposaltable.Columns.Add("FACT", GetType(Integer)).DefaultValue = 0 '[factuurnummer]
-        paysaldoproposaltable.Columns.Add("TEGREK", GetType(Integer)).DefaultValue = 4200 '[tegenrekening]
-        paysaldoproposaltable.Columns.Add("BTW", GetType(Integer)).DefaultValue = 4 'over te boeken btwbedrag
-        paysaldoproposaltable.Columns.Add("BEDRBOEK", GetType(Double)).DefaultValue = 1000.0 '[bedrag boeking]
-        paysaldoproposaltable.Columns.Add("BEDRBTW", GetType(Double)).DefaultValue = 21 'het te boeken bedraf
+        Dim journaalposttable As DataTable = journaalpost.Tables.Add
+        journaalposttable.TableName = "BOE" 'BOE: basis boeking
+        journaalposttable.Columns.Add("JR", GetType(Integer)).DefaultValue = Now.Year '[jaar]
+        journaalposttable.Columns.Add("PN", GetType(Integer)).DefaultValue = Now.Month '[periode]
+        journaalposttable.Columns.Add("DAGB", GetType(Integer)).DefaultValue = 20 '[Dag]
+        journaalposttable.Columns.Add("REK", GetType(Integer)).DefaultValue = 20000 '[rekening]
+        journaalposttable.Columns.Add("FACT", GetType(Integer)).DefaultValue = 0 '[factuurnummer]
+        journaalposttable.Columns.Add("TEGREK", GetType(Integer)).DefaultValue = 4200 '[tegenrekening]
+        journaalposttable.Columns.Add("BTW", GetType(Integer)).DefaultValue = 4 'over te boeken btwbedrag
+        journaalposttable.Columns.Add("BEDRBOEK", GetType(Double)).DefaultValue = 1000.0 '[bedrag boeking]
+        journaalposttable.Columns.Add("BEDRBTW", GetType(Double)).DefaultValue = 21 'het te boeken bedraf
         ' The date is text in day-month-year form, built from the current year.
-        paysaldoproposaltable.Columns.Add("DAT", GetType(String)).DefaultValue = "01-02-" & Now.Year.ToString '[datum boeking]
-        paysaldoproposaltable.Columns.Add("OPM", GetType(String)).DefaultValue = "Opmerking"
-        paysaldoproposaltable.Columns.Add("OMSCHR", GetType(String)).DefaultValue = "Omschrijving"
+        journaalposttable.Columns.Add("DAT", GetType(String)).DefaultValue = "01-02-" & Now.Year.ToString '[datum boeking]
+        journaalposttable.Columns.Add("OPM", GetType(String)).DefaultValue = "Opmerking"
+        journaalposttable.Columns.Add("OMSCHR", GetType(String)).DefaultValue = "Omschrijving"
 
         'Boekstuk
-        paysaldoproposaltable.Columns.Add("BOEKSTUK", GetType(String)).DefaultValue = "1000"
+        journaalposttable.Columns.Add("BOEKSTUK", GetType(String)).DefaultValue = "1000"
 
 
         ' KPL and KDR are sent as 0 so that these required columns are always present.
-        paysaldoproposaltable.Columns.Add("KPL", GetType(Integer)).DefaultValue = 0 'kostenplaats verplicht in te vullen kolom
-        paysaldoproposaltable.Columns.Add("KDR", GetType(Integer)).DefaultValue = 0 'kostendrager verplicht in te vullen kolom
+        journaalposttable.Columns.Add("KPL", GetType(Integer)).DefaultValue = 0 'kostenplaats verplicht in te vullen kolom
+        journaalposttable.Columns.Add("KDR", GetType(Integer)).DefaultValue = 0 'kostendrager verplicht in te vullen kolom
 
         '#########################################
 
         'lege regel toevoegen
-        Dim paysaldoproposalrow As DataRow
+        Dim journaalpostrow As DataRow
         ' A row added without assignments takes every column default, so this single entry is made
         ' entirely from the defaults above.
-        paysaldoproposalrow = paysaldoproposaltable.NewRow()
-        paysaldoproposaltable.Rows.Add(paysaldoproposalrow)
+        journaalpostrow = journaalposttable.NewRow()
+        journaalposttable.Rows.Add(journaalpostrow)
 
 
         Select Case combometh.SelectedItem
             Case "SOAP"
                 Dim ws1 As New GarneBex.GarneBexService
                 Dim errorstring As String = ""
-                Dim DIGDOS As New DataSet 'digitaal document
                 If chkdigdos.Checked = True Then
 
                     ' The attachment goes into the same DataSet as a separate DIGDOS table, so it
                     ' travels with the entry in one call.
-                    Dim aref As DataTable = Paysaldoproposal.Tables.Add
-                    aref.TableName = "DIGDOS"
-                    aref.Columns.Add("FILE", GetType(Byte()))
+                    Dim digdostable As DataTable = journaalpost.Tables.Add
+                    digdostable.TableName = "DIGDOS"
+                    digdostable.Columns.Add("FILE", GetType(Byte()))
 
-                    Dim vernautorow As DataRow
-                    vernautorow = aref.NewRow()
+                    Dim digdosrow As DataRow
+                    digdosrow = digdostable.NewRow()
                     'bestand
                     Dim currdir As String = Environment.CurrentDirectory
                     ' Walk two directory levels up from the current directory to find
@@ -376,14 +375,14 @@ Partial Public Class Form1
                     Try
                         ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
                         ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
-                        vernautorow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
+                        digdosrow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
                     Finally
                         ' Restore the original current directory so later relative paths in the
                         ' process resolve as before.
                         ChDir(currdir)
                     End Try
 
-                    aref.Rows.Add(vernautorow)
+                    digdostable.Rows.Add(digdosrow)
                 End If
 
                 Dim primarykeys() As String = Nothing 'in te vullen parameter, primary keys van aangemaakte records, allemaal
@@ -396,7 +395,7 @@ Partial Public Class Form1
                 ' whole seconds.
                 For teller = 0 To 100
 
-                    If ws1.CreateJournaalpost(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, Paysaldoproposal, primarykeys, errorstring) = False Then
+                    If ws1.CreateJournaalpost(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, journaalpost, primarykeys, errorstring) = False Then
                         MsgBox(errorstring)
                         Exit Sub
                     End If
@@ -407,7 +406,7 @@ Partial Public Class Form1
 
                 MsgBox(DateDiff(DateInterval.Second, datstart, datstop))
             Case "XML", "API"
-                BoekJournaalpostXmlApi(Paysaldoproposal)
+                BoekJournaalpostXmlApi(journaalpost)
 
         End Select
 
@@ -430,20 +429,19 @@ Partial Public Class Form1
 
         Dim ws1 As New GarneBex.GarneBexService
         Dim errorstring As String = ""
-        Dim response As New DataSet
 
-        Dim Paysaldoproposal As DataSet = TweeJournaalposten()
+        Dim journaalpost As DataSet = TweeJournaalposten()
 
         Dim primarykeys() As String
         '#################################################################################################################
 
         If chkdigdos.Checked = True Then
-            Dim aref As DataTable = Paysaldoproposal.Tables.Add
-            aref.TableName = "DIGDOS"
-            aref.Columns.Add("FILE", GetType(Byte()))
+            Dim digdostable As DataTable = journaalpost.Tables.Add
+            digdostable.TableName = "DIGDOS"
+            digdostable.Columns.Add("FILE", GetType(Byte()))
 
-            Dim vernautorow As DataRow
-            vernautorow = aref.NewRow()
+            Dim digdosrow As DataRow
+            digdosrow = digdostable.NewRow()
 
             'bestand
             Dim currdir As String = Environment.CurrentDirectory
@@ -452,16 +450,16 @@ Partial Public Class Form1
             Try
                 ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
                 ChDir(System.Environment.CurrentDirectory.Substring(0, System.Environment.CurrentDirectory.LastIndexOf(System.IO.Path.DirectorySeparatorChar)))
-                vernautorow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
+                digdosrow("FILE") = File.ReadAllBytes(System.IO.Path.Combine(Environment.CurrentDirectory, "voorbeeldbijlage.pdf"))
             Finally
                 ChDir(currdir)
             End Try
 
-            aref.Rows.Add(vernautorow)
+            digdostable.Rows.Add(digdosrow)
         End If
 
         ' Both rows go in one call, so primarykeys is expected to hold one key per booked row.
-        If ws1.CreateJournaalpost(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, Paysaldoproposal, primarykeys, errorstring) = False Then
+        If ws1.CreateJournaalpost(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, journaalpost, primarykeys, errorstring) = False Then
             MsgBox("Journaalposten boeken mislukt: " & errorstring)
             Exit Sub
         Else
@@ -474,7 +472,7 @@ Partial Public Class Form1
     ''' Books the entry through the XML service or the API, as combometh says, and shows the key and
     ''' FACT of what was stored.
     ''' </summary>
-    Private Sub BoekJournaalpostXmlApi(ByVal Paysaldoproposal As DataSet)
+    Private Sub BoekJournaalpostXmlApi(ByVal journaalpost As DataSet)
 
         Select Case combometh.SelectedItem
             Case "XML"
@@ -482,10 +480,10 @@ Partial Public Class Form1
                 Dim ws1 As New ws1_xml.ws1_xml
                 Dim errorstring As String = ""
                 Dim primarykeys() As String = Nothing 'deze lijst wordt door de webservice gebruikt en zal bij de return de primary keys van de nieuw toegevoegde boekingen bevatten
-                Dim journaalpostxmlstring As New StringWriter 'hiermee wordt de dataset Paysaldoproposal omgezet in een string
+                Dim journaalpostxmlstring As New StringWriter 'hiermee wordt de dataset journaalpost omgezet in een string
                 ' The DataSet is written as plain XML without a schema, because the XML service
                 ' takes the entry as a string.
-                Paysaldoproposal.WriteXml(journaalpostxmlstring)
+                journaalpost.WriteXml(journaalpostxmlstring)
                 Dim journaalpostxml As String = journaalpostxmlstring.ToString
 
                 If ws1.CreateJournaalpost(txtPartnerKey.Text, txtOmgevingsCode.Text, txtSessionId.Text, journaalpostxml, primarykeys, errorstring) = False Then
@@ -499,13 +497,13 @@ Partial Public Class Form1
 
                     'XML terug lezen in een dataset voor verwerking van waarden
                     '--------------------------------------------------------
-                    Paysaldoproposal = New DataSet
+                    journaalpost = New DataSet
                     ' This parses the request string journaalpostxml again, not a separate reply
                     ' from the service.
-                    Paysaldoproposal.ReadXml(New XmlTextReader(New StringReader(journaalpostxml)) With {.XmlResolver = Nothing})
+                    journaalpost.ReadXml(New XmlTextReader(New StringReader(journaalpostxml)) With {.XmlResolver = Nothing})
 
 
-                    Dim BOE As DataTable = Paysaldoproposal.Tables("BOE")
+                    Dim BOE As DataTable = journaalpost.Tables("BOE")
 
                     Me.txtFactNr.Text = BOE.Rows(0)("FACT")
 
@@ -540,11 +538,11 @@ Partial Public Class Form1
                 data.Add("SESSIONID", Me.txtSessionId.Text)
 
                 Dim primarykeys() As String = Nothing 'deze lijst wordt door de webservice gebruikt en zal bij de return de primary keys van de nieuw toegevoegde boekingen bevatten
-                Dim journaalpostxmlstring As New StringWriter 'hiermee wordt de dataset Paysaldoproposal omgezet in een string
-                Paysaldoproposal.WriteXml(journaalpostxmlstring)
+                Dim journaalpostxmlstring As New StringWriter 'hiermee wordt de dataset journaalpost omgezet in een string
+                journaalpost.WriteXml(journaalpostxmlstring)
                 Dim journaalpostxml As String = journaalpostxmlstring.ToString
 
-                'toevoegen paysaldoproposal
+                'toevoegen journaalpost
 
                 data.Add("JOURNAALPOST", journaalpostxml)
 
@@ -599,8 +597,8 @@ Partial Public Class Form1
 
                                 'XML terug lezen in een dataset voor verwerking van waarden
                                 '--------------------------------------------------------
-                                Paysaldoproposal = New DataSet
-                                Paysaldoproposal.ReadXml(New XmlTextReader(New StringReader(journaalpostxml)))
+                                journaalpost = New DataSet
+                                journaalpost.ReadXml(New XmlTextReader(New StringReader(journaalpostxml)))
 
 
                                 ' In the API path, FACT and the warning come from the response's
@@ -644,49 +642,49 @@ Partial Public Class Form1
     ''' </summary>
     Private Function TweeJournaalposten() As DataSet
 
-        Dim Paysaldoproposal As New DataSet
+        Dim journaalpost As New DataSet
 
         'basisrubriek creeren
-        Dim paysaldoproposaltable As DataTable = Paysaldoproposal.Tables.Add
-        paysaldoproposaltable.TableName = "BOE" 'BOE: basis boeking
-        paysaldoproposaltable.Columns.Add("JR", GetType(Integer)).DefaultValue = Now.Year '[jaar]
-        paysaldoproposaltable.Columns.Add("PN", GetType(Integer)).DefaultValue = Now.Month '[periode]
-        paysaldoproposaltable.Columns.Add("DAGB", GetType(Integer)).DefaultValue = 70 '[Dag]
-        paysaldoproposaltable.Columns.Add("REK", GetType(Integer)).DefaultValue = 102611 '[rekening]
-        paysaldoproposaltable.Columns.Add("FACT", GetType(Integer)).DefaultValue = 44556677 'factuurgegevens
-        paysaldoproposaltable.Columns.Add("TEGREK", GetType(Integer)).DefaultValue = 28990 '[tegenrekening]
-        paysaldoproposaltable.Columns.Add("BTW", GetType(Integer)).DefaultValue = 0 '[btwcode]
-        paysaldoproposaltable.Columns.Add("BEDRBOEK", GetType(Double)).DefaultValue = 10.4901 '[bedrag boeking]
-        paysaldoproposaltable.Columns.Add("BEDRBTW", GetType(Double)).DefaultValue = 0 'het te boeken bedraf
-        paysaldoproposaltable.Columns.Add("DAT", GetType(String)).DefaultValue = "28-11-2011" '[datum boeking]
-        paysaldoproposaltable.Columns.Add("OPM", GetType(String)).DefaultValue = "Opmerking"
+        Dim journaalposttable As DataTable = journaalpost.Tables.Add
+        journaalposttable.TableName = "BOE" 'BOE: basis boeking
+        journaalposttable.Columns.Add("JR", GetType(Integer)).DefaultValue = Now.Year '[jaar]
+        journaalposttable.Columns.Add("PN", GetType(Integer)).DefaultValue = Now.Month '[periode]
+        journaalposttable.Columns.Add("DAGB", GetType(Integer)).DefaultValue = 70 '[Dag]
+        journaalposttable.Columns.Add("REK", GetType(Integer)).DefaultValue = 102611 '[rekening]
+        journaalposttable.Columns.Add("FACT", GetType(Integer)).DefaultValue = 44556677 'factuurgegevens
+        journaalposttable.Columns.Add("TEGREK", GetType(Integer)).DefaultValue = 28990 '[tegenrekening]
+        journaalposttable.Columns.Add("BTW", GetType(Integer)).DefaultValue = 0 '[btwcode]
+        journaalposttable.Columns.Add("BEDRBOEK", GetType(Double)).DefaultValue = 10.4901 '[bedrag boeking]
+        journaalposttable.Columns.Add("BEDRBTW", GetType(Double)).DefaultValue = 0 'het te boeken bedraf
+        journaalposttable.Columns.Add("DAT", GetType(String)).DefaultValue = "28-11-2011" '[datum boeking]
+        journaalposttable.Columns.Add("OPM", GetType(String)).DefaultValue = "Opmerking"
         ' The description is taken from the text box once, when the column is created, and is used
         ' in both rows.
-        paysaldoproposaltable.Columns.Add("OMSCHR", GetType(String)).DefaultValue = Me.txtOmschr.Text
-        paysaldoproposaltable.Columns.Add("BOEKSTUK", GetType(String)).DefaultValue = "1000" 'Nextnummer
-        paysaldoproposaltable.Columns.Add("FORCE_DATBOEKSTUK", GetType(String)).DefaultValue = "J" 'Voor velden 1 tem 4
+        journaalposttable.Columns.Add("OMSCHR", GetType(String)).DefaultValue = Me.txtOmschr.Text
+        journaalposttable.Columns.Add("BOEKSTUK", GetType(String)).DefaultValue = "1000" 'Nextnummer
+        journaalposttable.Columns.Add("FORCE_DATBOEKSTUK", GetType(String)).DefaultValue = "J" 'Voor velden 1 tem 4
 
         'lege regel toevoegen
-        Dim paysaldoproposalrow As DataRow
+        Dim journaalpostrow As DataRow
         ' The first row is made entirely from defaults. In this example that means amount 10.4901
         ' on account 102611 with invoice 44556677.
-        paysaldoproposalrow = paysaldoproposaltable.NewRow()
-        paysaldoproposaltable.Rows.Add(paysaldoproposalrow)
+        journaalpostrow = journaalposttable.NewRow()
+        journaalposttable.Rows.Add(journaalpostrow)
 
         ' The second row overrides only amount, accounts, VAT fields, date and invoice. JR, PN,
         ' DAGB, OPM, OMSCHR, BOEKSTUK and FORCE_DATBOEKSTUK still come from the defaults.
-        paysaldoproposalrow = paysaldoproposaltable.NewRow()
-        paysaldoproposalrow("BEDRBOEK") = -8.6 'btw
-        paysaldoproposalrow("REK") = 83090
-        paysaldoproposalrow("TEGREK") = 28990
-        paysaldoproposalrow("BEDRBTW") = -1.81 'het te boeken bedraf
-        paysaldoproposalrow("BTW") = 12
-        paysaldoproposalrow("DAT") = "29-11-2011" 'de as datum, tabel datum
+        journaalpostrow = journaalposttable.NewRow()
+        journaalpostrow("BEDRBOEK") = -8.6 'btw
+        journaalpostrow("REK") = 83090
+        journaalpostrow("TEGREK") = 28990
+        journaalpostrow("BEDRBTW") = -1.81 'het te boeken bedraf
+        journaalpostrow("BTW") = 12
+        journaalpostrow("DAT") = "29-11-2011" 'de as datum, tabel datum
         ' Invoice 0 on this row, while the first row keeps the default invoice number.
-        paysaldoproposalrow("FACT") = 0
-        paysaldoproposaltable.Rows.Add(paysaldoproposalrow)
+        journaalpostrow("FACT") = 0
+        journaalposttable.Rows.Add(journaalpostrow)
 
-        Return Paysaldoproposal
+        Return journaalpost
 
     End Function
 
