@@ -105,9 +105,9 @@ Partial Public Class Form1
                 dsx.Tables.Add(dt.Copy)
                 Dim sw As New StringWriter()
                 dsx.WriteXml(sw)
-                Dim retstrx As String = sw.ToString()
+                Dim selectiexml As String = sw.ToString()
 
-                If Not ws1X.GetStamtabelRecords(partnerkey, omgevingscode_demoadministratie, txtSessionId.Text, retstrx, xmlretval, ws1retval) Then
+                If Not ws1X.GetStamtabelRecords(partnerkey, omgevingscode_demoadministratie, txtSessionId.Text, selectiexml, xmlretval, ws1retval) Then
                     MsgBox("XML-GetStamTabelRecords mislukt: " & ws1retval)
                 Else
                     ' With XmlResolver set to Nothing the reader does not resolve external DTDs or
@@ -144,17 +144,17 @@ Partial Public Class Form1
                 dt.Rows.Add(drxapi)
                 Dim dsapix As New DataSet
                 dsapix.Tables.Add(dt.Copy)
-                Dim swapix As New StringWriter()
-                dsapix.WriteXml(swapix)
-                Dim retstrapix As String = swapix.ToString()
-                data.Add("SELECTIE", retstrapix)
+                Dim sw As New StringWriter()
+                dsapix.WriteXml(sw)
+                Dim selectiexml As String = sw.ToString()
+                data.Add("SELECTIE", selectiexml)
                 Try
-                    Using x As New System.Net.WebClient
+                    Using wc As New System.Net.WebClient
                         Dim byteArray As Byte()
 
                         ' UploadValues posts the collection as a form-encoded body. SELECTIE
                         ' carries the whole XML selection as one field value.
-                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
+                        byteArray = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
                         Dim response As String
 
                         ' The reply bytes are decoded as UTF-8 whatever charset the server
@@ -300,10 +300,10 @@ Partial Public Class Form1
                 data.Add("STAMTABEL", stamtabel)
 
                 Try
-                    Using x As New System.Net.WebClient
+                    Using wc As New System.Net.WebClient
                         Dim byteArray As Byte()
 
-                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
+                        byteArray = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
                         Dim response As String
 
                         response = System.Text.Encoding.UTF8.GetString(byteArray)
@@ -404,10 +404,10 @@ Partial Public Class Form1
                 Dim stamtabel As String = sw.ToString()
                 data.Add("STAMTABEL", stamtabel)
                 Try
-                    Using x As New System.Net.WebClient
+                    Using wc As New System.Net.WebClient
                         Dim byteArray As Byte()
 
-                        byteArray = x.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
+                        byteArray = wc.UploadValues(My.Settings.ixrivex_ws1_api, "post", data)
                         Dim response As String
 
                         response = System.Text.Encoding.UTF8.GetString(byteArray)
