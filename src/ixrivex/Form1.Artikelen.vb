@@ -28,20 +28,20 @@ Partial Public Class Form1
         Dim ORDERBY As String
         Dim TABLE As String = "ARTAFB"
 
-        Dim DATA_NAAR_VA As String
+        Dim MUTDATE_VA As String
 
         ' Joined with TAB into four field names: ART, STD, ZKSL and the AFBEELDING shown below.
         SQLSELECTFIELDS = "ART" + TAB + "STD" + TAB + "ZKSL" + TAB + "AFBEELDING"
         ORDERBY = "ART"
 
-        DATA_NAAR_VA = ""
+        MUTDATE_VA = ""
 
-        ' DATA_NAAR_VA stays empty when the box is unchecked. The empty string is what stops the
+        ' MUTDATE_VA stays empty when the box is unchecked. The empty string is what stops the
         ' MUTDATE_VA column from being added below.
         If CheckBox1.Checked Then
             ' The DateTime is turned into a string here and back into a DateTime when it becomes a
             ' column default. Both conversions use the current culture.
-            DATA_NAAR_VA = DateTimePicker1.Value
+            MUTDATE_VA = DateTimePicker1.Value
         End If
 
         Dim ds As New DataSet
@@ -84,7 +84,7 @@ Partial Public Class Form1
 
                 ' Added only when a date is set, so the criteria schema has one more column in
                 ' that case.
-                If Not String.IsNullOrEmpty(DATA_NAAR_VA) Then criteriaTable.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = DATA_NAAR_VA
+                If Not String.IsNullOrEmpty(MUTDATE_VA) Then criteriaTable.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = MUTDATE_VA
                 criteriaTable.Columns.Add("ART.BLOKWEBSHOP", GetType(String)).DefaultValue = "N"
 
                 ' Exactly one criteria row is sent. It holds nothing but the column defaults set
@@ -144,7 +144,7 @@ Partial Public Class Form1
                 DT_CRITERIA.Columns.Add("PAGESIZE", GetType(Int32)).DefaultValue = 0
                 DT_CRITERIA.Columns.Add("SELECTPAGE", GetType(Int32)).DefaultValue = 0
 
-                If Not String.IsNullOrEmpty(DATA_NAAR_VA) Then DT_CRITERIA.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = DATA_NAAR_VA
+                If Not String.IsNullOrEmpty(MUTDATE_VA) Then DT_CRITERIA.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = MUTDATE_VA
                 DT_CRITERIA.Columns.Add("ART.BLOKWEBSHOP", GetType(String)).DefaultValue = "N"
 
                 DR_CRITERIA = DT_CRITERIA.NewRow()
@@ -206,7 +206,7 @@ Partial Public Class Form1
                 criteriaTable.Columns.Add("PAGESIZE", GetType(Int32)).DefaultValue = 0 ' Aantal records voor opvragen record
                 criteriaTable.Columns.Add("SELECTPAGE", GetType(Int32)).DefaultValue = 1 ' Te selecteren pagina
 
-                If Not String.IsNullOrEmpty(DATA_NAAR_VA) Then criteriaTable.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = DATA_NAAR_VA
+                If Not String.IsNullOrEmpty(MUTDATE_VA) Then criteriaTable.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = MUTDATE_VA
                 criteriaTable.Columns.Add("ART.BLOKWEBSHOP", GetType(String)).DefaultValue = "N"
 
                 criteriaRow = criteriaTable.NewRow()
@@ -297,7 +297,7 @@ Partial Public Class Form1
         Dim MAXRESULT As Int32
         Dim TABLE As String = "ARTTAAL"
 
-        Dim DATA_NAAR_VA As String
+        Dim MUTDATE_VA As String
 
         ' Joined with TAB into two field names: ART and OMSCHR.
         SQLSELECTFIELDS = "ART" + TAB + "OMSCHR"
@@ -323,10 +323,10 @@ Partial Public Class Form1
         WHEREOPERATORS += "<="
         WHEREVALUES += "00014-017"
 
-        DATA_NAAR_VA = ""
+        MUTDATE_VA = ""
 
         If CheckBox1.Checked Then
-            DATA_NAAR_VA = DateTimePicker1.Value
+            MUTDATE_VA = DateTimePicker1.Value
         End If
 
         Dim ds As New DataSet
@@ -366,7 +366,7 @@ Partial Public Class Form1
                 criteriaTable.Columns.Add("SELECTPAGE", GetType(Int32)).DefaultValue = 0
 
                 ' Unlike Button11, no ART.BLOKWEBSHOP column is sent for ARTTAAL.
-                If Not String.IsNullOrEmpty(DATA_NAAR_VA) Then criteriaTable.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = DATA_NAAR_VA
+                If Not String.IsNullOrEmpty(MUTDATE_VA) Then criteriaTable.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = MUTDATE_VA
 
                 criteriaRow = criteriaTable.NewRow()
 
@@ -421,7 +421,7 @@ Partial Public Class Form1
                 DT_CRITERIA.Columns.Add("PAGESIZE", GetType(Int32)).DefaultValue = 0
                 DT_CRITERIA.Columns.Add("SELECTPAGE", GetType(Int32)).DefaultValue = 0
 
-                If Not String.IsNullOrEmpty(DATA_NAAR_VA) Then DT_CRITERIA.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = DATA_NAAR_VA
+                If Not String.IsNullOrEmpty(MUTDATE_VA) Then DT_CRITERIA.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = MUTDATE_VA
 
                 DR_CRITERIA = DT_CRITERIA.NewRow()
                 DT_CRITERIA.Rows.Add(DR_CRITERIA)
@@ -476,7 +476,7 @@ Partial Public Class Form1
                 criteriaTable.Columns.Add("PAGESIZE", GetType(Int32)).DefaultValue = 2
                 criteriaTable.Columns.Add("SELECTPAGE", GetType(Int32)).DefaultValue = 1
 
-                If Not String.IsNullOrEmpty(DATA_NAAR_VA) Then criteriaTable.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = DATA_NAAR_VA
+                If Not String.IsNullOrEmpty(MUTDATE_VA) Then criteriaTable.Columns.Add("MUTDATE_VA", GetType(DateTime)).DefaultValue = MUTDATE_VA
 
                 criteriaRow = criteriaTable.NewRow()
                 criteriaTable.Rows.Add(criteriaRow)
@@ -540,11 +540,11 @@ Partial Public Class Form1
     ''' CheckBox1 and DateTimePicker1 as Button11_Click sends it.
     ''' </summary>
     Private Function HaalArtikelData(ByVal tabel As String, ByVal selectfields As String, ByVal wherefields As String, ByVal whereoperators As String, ByVal wherevalues As String, ByVal orderby As String) As DataSet
-        Dim DATA_NAAR_VA As String = ""
+        Dim MUTDATE_VA As String = ""
         If CheckBox1.Checked Then
-            DATA_NAAR_VA = DateTimePicker1.Value
+            MUTDATE_VA = DateTimePicker1.Value
         End If
-        Return HaalStamtabelRecords(tabel, selectfields, wherefields, whereoperators, wherevalues, orderby, DATA_NAAR_VA)
+        Return HaalStamtabelRecords(tabel, selectfields, wherefields, whereoperators, wherevalues, orderby, MUTDATE_VA)
     End Function
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
