@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Every job of the program over SOAP, each against a fresh stand-in.</summary>
+''' <summary>Every button of the program over SOAP, each against a fresh stand-in.</summary>
 Public Class SoapTests
     Inherits StandIn
 

@@ -1,4 +1,4 @@
-''' <summary>The jobs whose XML or API branch takes its own path, each against a fresh stand-in.</summary>
+''' <summary>The buttons whose XML or API branch takes its own path, each against a fresh stand-in.</summary>
 Public Class XmlApiTests
     Inherits StandIn
 
